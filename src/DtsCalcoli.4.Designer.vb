@@ -9,7 +9,7 @@ Partial Public Class DtsCalcoli
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Function AddImportiStipendiMensiliRow(ByVal CodiceLavoratore As String, ByVal Anno As Short, ByVal Mese As String, ByVal Stipendio As Decimal, ByVal Contingenza As Decimal, ByVal Aggiuntivi As Single, ByVal RapportoOre As Single, ByVal StipendioBase As Decimal, ByVal ContingenzaEffettiva As Decimal, ByVal DataCalcoloStipendio As Date) As ImportiStipendiMensiliRow
+        Public Overloads Function AddImportiStipendiMensiliRow(ByVal CodiceLavoratore As String, ByVal Anno As Short, ByVal Mese As String, ByVal Stipendio As Decimal, ByVal Contingenza As Decimal, ByVal Aggiuntivi As Single, ByVal RapportoOre As Single, ByVal StipendioBase As Decimal, ByVal ContingenzaEffettiva As Decimal, ByVal DataCalcoloStipendio As Date) As ImportiStipendiMensiliRow
             Dim rowImportiStipendiMensiliRow As ImportiStipendiMensiliRow = CType(Me.NewRow,ImportiStipendiMensiliRow)
             Dim columnValuesArray() As Object = New Object() {CodiceLavoratore, Anno, Mese, Stipendio, Contingenza, Aggiuntivi, Nothing, Nothing, Nothing, RapportoOre, StipendioBase, Nothing, ContingenzaEffettiva, Nothing, Nothing, Nothing, Nothing, DataCalcoloStipendio}
             rowImportiStipendiMensiliRow.ItemArray = columnValuesArray

@@ -468,7 +468,7 @@ Partial Public Class DtsCalcoli
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Sub AddAnniPreruoloReligioneRow(ByVal row As AnniPreruoloReligioneRow)
+        Public Overloads Sub AddAnniPreruoloReligioneRow(ByVal row As AnniPreruoloReligioneRow)
             Me.Rows.Add(row)
         End Sub
         

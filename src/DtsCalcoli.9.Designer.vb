@@ -555,7 +555,7 @@ Partial Public Class DtsCalcoli
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Sub AddImportiScattiStipRow(ByVal row As ImportiScattiStipRow)
+        Public Overloads Sub AddImportiScattiStipRow(ByVal row As ImportiScattiStipRow)
             Me.Rows.Add(row)
         End Sub
         

@@ -550,7 +550,7 @@ Module VbAvvioCarriera
         End Try
    End Sub
 
-    Friend Sub MsgBar(ByRef rsMsg As String, ByRef rPauseFlag As Short)
+    Friend Sub MsgBar(ByRef rsMsg As String, Optional ByRef rPauseFlag As Short = 0)
 
         ' An empty message restores the "Pronto" text, and a pause flag of 1 appends a waiting
         ' suffix. MdiInizio's status bar must be reachable, since ScrivePensSET calls this during
