@@ -255,7 +255,9 @@ Public Class FrmAnagrafe
 
         TxtSesso.Text = C_Anagrafe.Sesso
 
-        CmbMeseStipendio.SelectedValue = C_Anagrafe.MeseCalcoloStipendio
+        ' I valori delle colonne NumeroMese e CodiceMansione sono Short: Mono confronta il valore col tipo
+        CmbMeseStipendio.SelectedValue = CShort(C_Anagrafe.MeseCalcoloStipendio)
+        CmbTipoMansione.SelectedValue = CShort(C_Anagrafe.Carriera.CodiceMansioneImmissione)
         Try
             CmbAnnoStipendio.Text = C_Anagrafe.AnnoCalcoloStipendio
         Catch ex As Exception

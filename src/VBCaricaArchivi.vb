@@ -264,7 +264,9 @@ Module VBCaricaArchivi
             NuovaRiga("Nome") = C_Anagrafe.Nome
             NuovaRiga("AnniPreruolo") = C_Anagrafe.Carriera.AnniPreruolo
             NuovaRiga("MesiPreruolo") = C_Anagrafe.Carriera.MesiPreruolo
-            NuovaRiga("GiorniPreruolo") = C_Anagrafe.Carriera.MesiPreruolo
+            NuovaRiga("GiorniPreruolo") = C_Anagrafe.Carriera.GiorniPreruolo
+            NuovaRiga("MeseCalcolo") = C_Anagrafe.MeseCalcoloStipendio
+            NuovaRiga("AnnoCalcolo") = C_Anagrafe.AnnoCalcoloStipendio
             ' Text fields are written only when non-empty. A Nothing string also compares equal to
             ' "", so it is skipped and the column keeps its default.
             If C_Anagrafe.CodiceComuneNasc > "" Then

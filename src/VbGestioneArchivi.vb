@@ -260,21 +260,21 @@ Module VbGestioneArchivi
         Try
 
             DRecord = DsArchivi.Tables("Anagrafe").Rows.Find(CodDaSovrascrivere)
-            ' An existing row is updated in place, and FlagSalvaConNome picks which code
-            ' CaricaDati writes into it. A missing row is created from CodiceDaSalvare and
-            ' added whatever CaricaDati returns.
+            ' An existing row is updated in place; with FlagSalvaConNome it takes the new code
+            ' CodiceDaSalvare. A missing row is created from CodiceDaSalvare and added whatever
+            ' CaricaDati returns.
             If Not DRecord Is Nothing Then
                 'Ci sono i dati, li carico
                 If FlagSalvaConNome = 0 Then
                     'solo se non è un salva come
-                    If CaricaDati(DRecord, CodiceDaSalvare) = False Then
+                    If CaricaDati(DRecord, CodDaSovrascrivere) = False Then
                         MsgBar("Errore: Dati non salvati")
                         Return False
                     End If
 
                 Else
                     'è salva con nome o come
-                    If CaricaDati(DRecord, CodDaSovrascrivere) = False Then
+                    If CaricaDati(DRecord, CodiceDaSalvare) = False Then
                         MsgBar("Errore: Dati non salvati")
                         Return False
                     End If
