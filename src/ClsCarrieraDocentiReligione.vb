@@ -512,7 +512,7 @@ Public Class ClsCarrieraDocentiReligione
             GiorniPreruoloEff = 0
             NomeClasse = NomeClasseRicostruzione
             DataCorrente = _DataRichiestaRicostruzioneCarriera
-            NuovaDataCorrente = _DataCalcoloRicostruzioneCarriera
+            NuovaDataCorrente = DataCorrente
             DataConfermaRicostruzione = DataCorrente
 
             ' Requests after 1995 skip the pre-1996 loop. The assigned days start from legal plus
@@ -533,7 +533,7 @@ Public Class ClsCarrieraDocentiReligione
                     CodMotivazione = 141
                 End If
 
-                GiorniTotaliAssegnati = GiorniTotaliAssegnati + GiorniPreruoloEff
+                GiorniTotaliAssegnati = GiorniTotaliAssegnati + GiorniPreruoloGiuridico + GiorniEconResidui
 
                 ' The bound includes 31 December 1995. The check below leaves as soon as that date
                 ' is reached, and the counter at 1000 stops a loop that never advances.
@@ -605,7 +605,6 @@ Public Class ClsCarrieraDocentiReligione
                 GiorniMancantiMIP = 0
                 GiorniMancantiStipendiali = 0
                 GiorniMancantiFunzione = 0
-                GiorniTotaliAssegnati = GiorniMancantiStipendiali
                 Scatti96 = 0
                 ScattiRicostruzioneCarriera = 0
 

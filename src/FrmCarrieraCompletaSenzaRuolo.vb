@@ -18,6 +18,7 @@ Public Class FrmCarrieraCompletaSenzaRuolo
         'visualizza la carriera
         CkFlagPreruolo.Checked = C_Anagrafe.Carriera.FlagPreruolo
         CkFlagRicostruzioneCarriera.Checked = C_Anagrafe.Carriera.FlagRicostruzioneCarriera
+        CkFlagScattiBiennali.Checked = C_Anagrafe.Carriera.FlagCalcoloScattiBiennali
         ' Only the designer columns are shown, each bound through its DataPropertyName.
         GrdCarriera.AutoGenerateColumns = False
         GrdCarriera.DataSource = DsCalcoli.CarrieraRuoloReligione

@@ -88,6 +88,8 @@ Public Class FrmDataRicostruzioneCarriera
         Next
         Me.CkSiRicostruzione.Checked = False
         Me.MtxtDataRichiestaRicostruzioneCarriera.Text = ""
+        ' anche la carriera in memoria perde la data
+        VbAvvioCarriera.C_Anagrafe.Carriera.DataRichiestaRicostruzioneCarriera = ""
         'messo in comune il salvataggio vista appartenenza a tabella
         Try
             VbAvvioCarriera.CnArcDip.Open()

@@ -262,7 +262,7 @@ Partial Class FrmRicostruzioneCarrieraReligione
         '
         'ADpersonam
         '
-        Me.ADpersonam.DataPropertyName = "AdPersonam"
+        Me.ADpersonam.DataPropertyName = "ImportoAdPersonam"
         DataGridViewCellStyle21.Alignment = System.Windows.Forms.DataGridViewContentAlignment.MiddleRight
         DataGridViewCellStyle21.Format = "N0"
         DataGridViewCellStyle21.NullValue = Nothing

@@ -70,7 +70,8 @@ Public Class FrmRicostruzioneCarrieraReligione
             TxtAnniMilitare.Text = C_Anagrafe.Carriera.AnniMilitare.ToString
             TxtMesiMilitare.Text = C_Anagrafe.Carriera.MesiMilitare.ToString
             TxtGiorniMIlitare.Text = C_Anagrafe.Carriera.GiorniMilitare.ToString
-            CmbMansione.SelectedValue = C_Anagrafe.Carriera.CodiceMansioneImmissione
+            ' CodiceMansione e' Short: Mono confronta il valore col tipo
+            CmbMansione.SelectedValue = CShort(C_Anagrafe.Carriera.CodiceMansioneImmissione)
 
             ' One recalculation runs after every field is filled. The field handlers skip it
             ' during load because of the focus check.

@@ -39,6 +39,8 @@ Public Class FrmRiepilogoStipendi
         Dim Codice As Object
         Dim NomeMotivazione As String
 
+        ' Senza righe (creazione della maschera, tabella svuotata dal ricalcolo) non c'e' riga corrente
+        If BdsRiepilogoImporti.Current Is Nothing Then Exit Sub
         Codice = BdsRiepilogoImporti.Current("CodiceMotivazione")
 
 

@@ -28,7 +28,7 @@ Public Class FrmScattiStipendiPreruolo
             MtxtDataRichiestaRicostruzioneCarriera.Text = C_Anagrafe.Carriera.DataRichiestaRicostruzioneCarriera
 
         End If
-        CkFlagScattiBiennali.Checked = C_Anagrafe.Carriera.CKCalcoloScattiBiennali
+        CkFlagScattiBiennali.Checked = C_Anagrafe.Carriera.FlagCalcoloScattiBiennali
 
 
         ' Only the designer columns show, each bound by its DataPropertyName.

@@ -64,7 +64,7 @@ Public Class MdiInizio
         DsCalcoli.RiepilogoImportiStipendi.Clear()
         If CalcolaRiepilogoStipendi(DsCalcoli.RiepilogoImportiStipendi) = False Then Exit Sub
         If CalcolaStipendiMensili() = False Then Exit Sub
-        CalcolaStipendio()
+        If CalcolaStipendio() = False Then Exit Sub
         MsgBar("Calcolo stipendi effettuato", 0)
     End Sub
 

@@ -446,8 +446,8 @@ Errore:
 
     End Function
 
-    Friend Function ImpDetrazioni(ByVal DataCalcolo As Date, ByVal ImportoCor As Long, ByVal DetMoglie As Single, _
-                                  ByVal DetFigli As Single, ByVal DetFam As Single, ByVal DetLav As Single) As Boolean
+    Friend Function ImpDetrazioni(ByVal DataCalcolo As Date, ByVal ImportoCor As Long, ByRef DetMoglie As Single, _
+                                  ByRef DetFigli As Single, ByRef DetFam As Single, ByRef DetLav As Single) As Boolean
 
         Dim CNDet As OleDb.OleDbCommand
         Dim CNDDetMoglie As OleDb.OleDbCommand
@@ -552,8 +552,8 @@ Errore:
                     " and  ImportoIniziale <= " & CStr(ImportoD) & ""
 
         TabRDetLav = Dataset.Tables("DetrazioniLav").Select(StringaSel)
-        ' When no band matches, Last throws on the empty array. The exception is not caught in
-        ' this function.
+        ' Nessuna tabella in vigore alla data: nessuna detrazione, come senza tabelle
+        If TabRDetLav.Length = 0 Then Return False
         DetLav = TabRDetLav.Last.Item("importodetrazione") / 12
 
 

@@ -501,7 +501,7 @@ Module VbCalcoliTasse
     ''' <summary>
     ''' Returns the national tax on ImportoCorrente from the IRPEF brackets in force at DataCalcolo,
     ''' and sets PercMax to that bracket's rate. PercMax is reset to 0 only on the early exit for a
-    ''' non-positive amount or a year before 1980; the empty-table exit leaves it as passed.
+    ''' non-positive amount or a year before 1980; the exits with no table in force leave it as passed.
     ''' </summary>
     Public Function CalcoloIrpef(ByVal ImportoCorrente As Decimal, ByRef PercMax As Single, ByVal DataCalcolo As Date) As Decimal
 
@@ -561,6 +561,8 @@ Module VbCalcoliTasse
         StringaSql = "DataInizio <= #" & DataCalcolo.ToString("MM/dd/yyyy") & "#"
         Dim RigheTabella As DataRow()
         RigheTabella = DsIrpef.Tables("DateIrpef").Select(StringaSql)
+        ' Nessuna tabella in vigore alla data: come senza tabelle, imposta zero
+        If RigheTabella.Length = 0 Then Return 0
 
 
         'selezione delle ultime apliquote Irpef in vigore alal data di calcolo
@@ -589,8 +591,8 @@ Module VbCalcoliTasse
     End Function
     ''' <summary>
     ''' Appends one CLSRiduzione for each row of the latest Riduzioni date not after DataCalcolo,
-    ''' and adds to TotaleRid and TotaleRitAggiunte with +=. Callers therefore pass an empty
-    ''' collection and zeroed totals. Returns False only when Riduzioni has no dates.
+    ''' and adds to TotaleRid, TotaleRitAggiunte and TotaleRid13 with +=. Callers therefore pass an empty
+    ''' collection and zeroed totals. Returns False only when no Riduzioni date is in force at DataCalcolo.
     ''' </summary>
     Public Function CalcoloRiduzioni(ByVal stipendio As Decimal, _
                                      ByVal Contingenza As Decimal, _
@@ -601,7 +603,7 @@ Module VbCalcoliTasse
                                      ByRef Riduz As Collection, _
                                      ByRef TotaleRid As Decimal, _
                                      ByRef TotaleRitAggiunte As Decimal, _
-                                        ByVal TotaleRid13 As Decimal) As Boolean
+                                        ByRef TotaleRid13 As Decimal) As Boolean
 
         Dim StringaSql As String
         Dim DsRiduzioni As New DataSet
@@ -649,6 +651,7 @@ Module VbCalcoliTasse
         SQLContingControl = "datainizio <= #" & DataCalcolo & "#"
         Dim RigheTabella As DataRow()
         RigheTabella = DsRiduzioni.Tables("DateRiduzioni").Select(SQLContingControl)
+        If RigheTabella.Length = 0 Then Return False
         Dim DataCaricata As Date = RigheTabella.Last.Item("DataInizio")
         SQLContingControl = "DataInizio = #" & DataCaricata & "#"
         Dim righeTabella1 As DataRow()

@@ -986,7 +986,7 @@ L0:     Select Case Err.Number
 
     ''' <summary>
     ''' Computes one month's pay for DataCalcoloStipendio into a single StipendioMese row. Returns
-    ''' False without summary rows, without a valid date, or without a row on or after that date.
+    ''' False without summary rows, without a valid date, or without a row on or before that date.
     ''' </summary>
     Friend Function CalcolaStipendio() As Boolean
         If DsCalcoli.StipendioMese.Count <> 0 Then DsCalcoli.StipendioMese.Clear()
@@ -1097,21 +1097,23 @@ L0:     Select Case Err.Number
 
         RapportoOre = OreTurno / OreSetimana
         datacomposta = DataCal
-        ShowFine = "DataCorrente >= #" & datacomposta.ToString("MM/dd/yyyy") & "#"
-        DrDataCorre = DsCalcoli.RiepilogoImportiStipendi.Select(ShowFine)
+        ShowFine = "DataCorrente <= #" & datacomposta.ToString("MM/dd/yyyy") & "#"
+        DrDataCorre = DsCalcoli.RiepilogoImportiStipendi.Select(ShowFine, "DataCorrente DESC")
         If DrDataCorre.Length = 0 Then
             MsgBar("ERRORE: Impossibile calcolare lo stipendio mensile ", 0)
             Return False
         End If
-        ' Select is given no sort, so this is the first matching row in the table's row order.
-        DataRif = DrDataCorre(0).Item("Datacorrente")
+        ' Gli importi sono quelli della riga in vigore nel mese (l'ultima con data non successiva);
+        ' mese, tabelle fiscali e tredicesima seguono il mese del calcolo.
+        DataRif = DataCal
         'Inserisce una riga in stipendio mese
         DrInserimento = DsCalcoli.StipendioMese.NewRow
         DrInserimento.Item("CodiceMansione") = CodMans
         DrInserimento.Item("CodiceLavoratore") = CodiDipende
         DrInserimento.Item("DataCalcolo") = DataCal
-        DsCalcoli.StipendioMese.Rows.Add(DrInserimento)
-        DrCalcola = DsCalcoli.StipendioMese.Rows(0)
+        ' La riga si aggiunge alla tabella a calcolo finito: Mono non riporta sulle etichette
+        ' collegate (scheda Stipendio dei resoconti) i valori scritti dopo l'aggiunta.
+        DrCalcola = DrInserimento
 
 
         AggiornaFormatoStampa(DataRif)
@@ -1341,6 +1343,7 @@ L0:     Select Case Err.Number
         ' tax, plus the thirteenth net of its own tax.
         ImptoNetto = (TotImptButto - MediaPerc * 12) / 12 - (IrpefMese + IrpefRegionale) + Ore13 - ImpIrpef
         DrCalcola.Item("stipendionetto") = ImptoNetto
+        DsCalcoli.StipendioMese.Rows.Add(DrInserimento)
 
         FlagCalcolaStipendio = 1
         Return True

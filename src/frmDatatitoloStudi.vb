@@ -47,6 +47,8 @@ Public Class FrmDataTitoloStudi
         For Each Riga As DataRow In RowsCarDoc
             Riga.Delete()
         Next
+        VbAvvioCarriera.C_Anagrafe.Carriera.DataInizioPossessoTitoloElementare = ClsCarrieraDocentiReligione.DataErrataTitolo
+        VbAvvioCarriera.C_Anagrafe.Carriera.DataInizioPossessoTitoloSuperiore = ClsCarrieraDocentiReligione.DataErrataTitolo
         CkSiPossessoTitolo.Checked = False
         MtxtDataConseguimentoTitoloElementare.Text = ""
         MtxtDataConseguimentoTitoloMedia.Text = ""
@@ -77,6 +79,8 @@ Public Class FrmDataTitoloStudi
         ' Load and Elimina read and delete the same two codes.
         RigheDatecarriera = VbAvvioCarriera.DsArchivi.DateCarriera.Select("CodiceLavoratore ='" & VbAvvioCarriera.C_Anagrafe.CodiceDipende & "' and CodiceMOtivazione = '171'")
         Try
+            ' La maschera e i servizi leggono le date dalla carriera in memoria
+            VbAvvioCarriera.C_Anagrafe.Carriera.DataInizioPossessoTitoloElementare = CDate(MtxtDataConseguimentoTitoloElementare.Text)
             If RigheDatecarriera.Length > 0 Then
                 ' CDate fails with InvalidCastException when the mask is incomplete or empty, so
                 ' no row is changed for this date and the secondary-school block still runs.
@@ -103,6 +107,7 @@ Public Class FrmDataTitoloStudi
 
         RigheDatecarriera = VbAvvioCarriera.DsArchivi.DateCarriera.Select("CodiceLavoratore ='" & VbAvvioCarriera.C_Anagrafe.CodiceDipende & "' and CodiceMOtivazione = '172'")
         Try
+            VbAvvioCarriera.C_Anagrafe.Carriera.DataInizioPossessoTitoloSuperiore = CDate(MtxtDataConseguimentoTitoloMedia.Text)
             If RigheDatecarriera.Length > 0 Then
                 RigheDatecarriera(0).Item("Datacorrente") = CDate(MtxtDataConseguimentoTitoloMedia.Text)
                 RigheDatecarriera(0).Item("CkFornito") = True
