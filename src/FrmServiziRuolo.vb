@@ -39,7 +39,9 @@ Public Class FrmServiziRuolo
         EtiCodiceMotivazione.DataBindings.Add("Text", DvServiziRuolo, "CodiceMotivazione")
         EtiCodiceDipende.DataBindings.Add("Text", DvServiziRuolo, "CodiceLavoratore")
         EtiOreMansione.DataBindings.Add("Text", DvServiziRuolo, "Oremansione")
-        MtxtDataIniziale.DataBindings.Add("Text", DvServiziRuolo, "DataInizio")
+        ' Formato "d" della cultura corrente, come la legge CDate: senza formato Mono scrive la data
+        ' con il TypeConverter (aaaa-mm-gg nella cultura invariante) e la maschera la scompone
+        MtxtDataIniziale.DataBindings.Add("Text", DvServiziRuolo, "DataInizio", True, DataSourceUpdateMode.OnValidation, Nothing, "d")
         TxtOre.DataBindings.Add("Text", DvServiziRuolo, "OrarioSvolto")
         TxtScattoStipendio.DataBindings.Add("Text", DvServiziRuolo, "PosizioneStipendio")
         TxtAdPersonam.DataBindings.Add("Text", DvServiziRuolo, "ImportoAdPersonam")
@@ -48,9 +50,17 @@ Public Class FrmServiziRuolo
         CmbTipoMansione.DataBindings.Add("SelectedValue", DvServiziRuolo, "CodiceMansione")
         CmbAnnoClasseStipendio.DataBindings.Add("SelectedValue", DvServiziRuolo, "AnnoClasseStipendio")
 
+        ' Mono porta nella riga anche i campi non toccati quando perdono il fuoco: un campo vuoto
+        ' non si converte e il fuoco resta bloccato; vuoto vale DBNull
+        For Each Campo As Control In New Control() {MtxtDataIniziale, TxtOre, TxtScattoStipendio, TxtAdPersonam, TxtOreAggiuntive}
+            AddHandler Campo.DataBindings(0).Parse, AddressOf CampoVuoto_Parse
+        Next
 
         ' The handler is added after all bindings exist, so it sees bound controls when it runs.
         AddHandler BmbServiziRuolo.PositionChanged, AddressOf BindingManagerBase_PositionChanged
+    End Sub
+    Private Sub CampoVuoto_Parse(ByVal sender As Object, ByVal e As ConvertEventArgs)
+        If CStr(e.Value).Trim("_"c, "/"c, " "c) = "" Then e.Value = DBNull.Value
     End Sub
     Private Sub CmdChiudi_Click(sender As Object, e As System.EventArgs) Handles CmdChiudi.Click
         ' Discards a pending edit so closing does not commit a half-filled row.
@@ -147,6 +157,8 @@ Public Class FrmServiziRuolo
         End If
         ' The sort is reapplied on every call, even when the filter is kept.
         DvPosizioniRetributive.Sort = "Posizione"
+        ' Cambiati filtro od ordine, Mono lascia l'elenco senza scelta: .NET sceglie la posizione corrente
+        If CmbAnnoClasseStipendio.SelectedIndex = -1 Then CmbAnnoClasseStipendio.SelectedIndex = BindingContext(DvPosizioniRetributive).Position
         Return True
     End Function
     ''' <summary>
@@ -235,15 +247,16 @@ Public Class FrmServiziRuolo
             MostraErrore(ex, "Nuovo dato ruolo")
         End Try
         Try
+            ' I valori di CodiceMansione e Posizione sono Short: Mono confronta il valore col tipo
             If Codicemansione = "" Then
-                CmbTipoMansione.SelectedValue = C_Anagrafe.Carriera.CodiceMansioneImmissione
+                CmbTipoMansione.SelectedValue = CShort(C_Anagrafe.Carriera.CodiceMansioneImmissione)
             Else
-                CmbTipoMansione.SelectedValue = Codicemansione
+                CmbTipoMansione.SelectedValue = CShort(Codicemansione)
 
             End If
             TxtAdPersonam.Text = ""
             TxtAnnoClasseStipendio.Text = "0"
-            CmbAnnoClasseStipendio.SelectedValue = 0
+            CmbAnnoClasseStipendio.SelectedValue = CShort(0)
             CmdElimina.Enabled = False
             CmdNuovo.Enabled = False
         Catch ex As Exception
@@ -321,6 +334,22 @@ Public Class FrmServiziRuolo
             BmbServiziRuolo.Current.Item("NomeClasseStipendio") = Nomeclasse95(Datacorrente, Annoclasse)
 
         End If
+        Try
+            ' In .NET EndCurrentEdit porta nella riga i valori cambiati dei controlli, in Mono no: li
+            ' scrive qui (i campi vuoti restano come li ha completati Salva)
+            For Each Legame As Binding In BmbServiziRuolo.Bindings
+                If Not TypeOf Legame.Control Is Label AndAlso Legame.Control.Text <> "" Then Legame.WriteValue()
+            Next
+            BmbServiziRuolo.EndCurrentEdit()
+            CnArcDip.Open()
+            ' Aggiorna il database
+            DaServiziRuolo.Update(DsArchivi, "ServiziRuolo")
+            DvServiziRuolo.Table.AcceptChanges()
+        Catch ex As Exception
+            MsgBox(ex.Message, MsgBoxStyle.Critical, "General Error")
+        Finally
+            CnArcDip.Close()
+        End Try
 
         MtxtDataIniziale.Focus()
         CmdNuovo.Enabled = True

@@ -194,6 +194,12 @@ Module VBCaricaArchivi
         DaDateCarriera.MissingSchemaAction = MissingSchemaAction.AddWithKey
         CreaComandi(DaDateCarriera)
 
+        '== Comando Servizi ruolo
+        Scc = "SELECT * FROM ServiziRuolo "
+        Dim ComandoSR As New OleDbCommand(Scc, CnArcDip)
+        DaServiziRuolo.SelectCommand = ComandoSR
+        DaServiziRuolo.MissingSchemaAction = MissingSchemaAction.AddWithKey
+        CreaComandi(DaServiziRuolo)
 
         '== Legge tabella Motivazione 
         Scc = "SELECT * FROM TabMotivazione "
@@ -222,6 +228,8 @@ Module VBCaricaArchivi
             DaDateCarriera.Fill(DsArchivi, "DateCarriera")
             '== Rempie tabella Motivazione 
             DaMotivazione.Fill(DsArchivi, "TabMotivazione")
+            '== Riempie tabella servizi ruolo
+            DaServiziRuolo.Fill(DsArchivi, "ServiziRuolo")
         Catch ex As Exception
             MostraErrore(ex, "Apre archivio stipendi, Comuni, Province")
         Finally

@@ -412,6 +412,11 @@ Module VbAvvioCarriera
         Dim cmPerc2 As New OleDbCommand(Sql, CnArcStip)
         Dim dadPerc2 As New OleDbDataAdapter(cmPerc2)
         dadPerc2.MissingSchemaAction = MissingSchemaAction.AddWithKey
+
+        Sql = "Select distinct * from PosizioniRetributive "
+        Dim cmPosizioni As New OleDbCommand(Sql, CnArcStip)
+        Dim DaPosizioniRetributive As New OleDbDataAdapter(cmPosizioni)
+        DaPosizioniRetributive.MissingSchemaAction = MissingSchemaAction.AddWithKey
         Try
 
             ' All fills share one open connection, which is closed in Finally. The first Fill that
@@ -433,6 +438,7 @@ Module VbAvvioCarriera
             daqdateVacaAUmenti.Fill(DsStipendi, "QDateVacaAumenti")
             daqdateCompensoAGg.Fill(DsStipendi, "QDateCompensoAggiuntivo")
             daqdateContingenza.Fill(DsStipendi, "QDateContingenza")
+            DaPosizioniRetributive.Fill(DsStipendi, "PosizioniRetributive")
         Catch ex As Exception
             MostraErrore(ex, "Apre archivio stipendi")
         Finally
