@@ -98,10 +98,11 @@ Public Class FrmArchiviSalva
         Try
 
             Dim RigaServizioPres As DataRow
-            ' Only rows with no class name are filled. The 1995 cutoff is tested against
+            ' Only rows with no class name and with a class year are filled (the services entered
+            ' in the program have neither). The 1995 cutoff is tested against
             ' DataInizio, despite the variable name; later starts get Nomeclasse95, the rest get
             ' "ND".
-            For Each RigaServizioPres In DsArchivi.ServiziPreruoloReligione.Select("NomeClasseStipendio is null")
+            For Each RigaServizioPres In DsArchivi.ServiziPreruoloReligione.Select("NomeClasseStipendio is null and AnnoClasseStipendio is not null")
                 Dim AnnoClasseStipendio As String = RigaServizioPres("AnnoClasseStipendio")
                 Dim DataFinePres As Date = RigaServizioPres("DataInizio")
                 Dim CodiceMansione As Integer = RigaServizioPres("CodiceMansione")
@@ -193,12 +194,13 @@ Public Class FrmArchiviSalva
 
             ' Anagrafe is saved first. If it fails, Return skips the related tables and
             ' AcceptChanges, and Finally still closes the connection.
+            ' Accepting a new Anagrafe row would also accept its services (AcceptRejectRule
+            ' Cascade), which then would never be written: the rows are accepted at the end.
+            DaAnagrafe.AcceptChangesDuringUpdate = False
             DaAnagrafe.Update(DsArchivi, "Anagrafe")
             Try
-                DaDatiPeriodiPensione.Update(DsArchivi, "DatiPeriodiPensione")
-                DaServiziRuolo.Update(DsArchivi, "ServiziRuolo")
-                DaServiziPreRuolo.Update(DsArchivi, "ServiziPreRuolo")
-                DaCompensiMensiliTotali.Update(DsArchivi, "CompensiMensiliTotali")
+                DaServiziPreruoloReligione.Update(DsArchivi, "ServiziPreruoloReligione")
+                DaDatiUtiliPreruolo.Update(DsArchivi, "DatiUtiliPreruoloReligione")
             Catch ex As Exception
                 MostraErrore(ex, "Errore in salvataggio Servizi")
             End Try
@@ -213,6 +215,7 @@ Public Class FrmArchiviSalva
 
         Finally
             CnArcDip.Close()
+            DaAnagrafe.AcceptChangesDuringUpdate = True
 
         End Try
 

@@ -163,7 +163,7 @@ Public Class FrmScegliDipende
 
             Dim RispEsporta As MsgBoxResult = CType(MsgBox("Esporto i dati di " & Cognome & " " & Nome & "?", MsgBoxStyle.OkCancel, "Attenzione"), MsgBoxResult)
             If RispEsporta = MsgBoxResult.Ok Then
-
+                EffettuaBackupArchivi(Cdl)
                 Exit Sub
             End If
 

@@ -148,7 +148,7 @@ Public Class FrmTabelle
                 TabellaNascita = GrdPensione.DataSource
                 NomeArchivioLavoro = Cartella & "\" & TabellaNascita & " " & Data1.ToOADate.ToString
             ElseIf TabControl1.SelectedIndex = 4 Then
-                TabellaNascita = GrdStipendi.DataSource
+                TabellaNascita = GrdStipendi.DataSource.ToString
                 NomeArchivioStipendi = Cartella & "\" & TabellaNascita & " " & Data1.ToOADate.ToString
                 DsStipendi.Tables(TabellaNascita).WriteXml(NomeArchivioStipendi, True)
 

@@ -26,12 +26,11 @@ Public Class MdiInizio
     End Sub
 
     Private Sub MdiInizio_FormClosing(ByVal sender As Object, ByVal e As FormClosingEventArgs) Handles Me.FormClosing
-        ' salvataggio in uscita e memoria del dipendente corrente in PensSET.dat
-        If FlagSalvaAlluscita = "S" AndAlso C_Anagrafe.Cognome > "" Then
-            SalvaDipende(C_Anagrafe.CodiceDipende, "", 0)
+        ' salvataggio in uscita: PensSET.dat ricorda il dipendente corrente
+        If FlagSalvaAlluscita = "S" Then
+            CodiceDipendeSalvatoInUscita = C_Anagrafe.CodiceDipende
+            ScrivePensSET()
         End If
-        CodiceDipendeSalvatoInUscita = C_Anagrafe.CodiceDipende
-        ScrivePensSET()
     End Sub
 
     ''' <summary>

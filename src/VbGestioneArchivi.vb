@@ -520,7 +520,8 @@ Module VbGestioneArchivi
         Dim Dialogo As OpenFileDialog
         Dim StringaConnessione As String
         Dim Percorso As String = ""
-        Dim Filtro As String = "(*.xls)|*.xls"
+        ' Sotto Mono il filtro distingue maiuscole e minuscole, e il backup si chiama .XLS
+        Dim Filtro As String = "(*.xls)|*.xls;*.XLS"
         Cartella = Application.StartupPath
         Dialogo = New OpenFileDialog
 
@@ -549,8 +550,8 @@ Module VbGestioneArchivi
         End Try
 
         NomeFileScelto = Dialogo.FileName
-        ' Dir returns only the file name, without the folder. The full path stays in
-        ' NomeFileScelto.
+        ' Dir returns only the file name, without the folder, so the connection takes the full
+        ' path in NomeFileScelto.
         NomeFile = Dir(Dialogo.FileName, FileAttribute.Normal)
         ' This takes the last three characters, for example xls for Backup.xls.
         Estensione = Right(NomeFile, 3)
@@ -558,7 +559,7 @@ Module VbGestioneArchivi
         Conn = New OleDbConnection
         VistaTabelle = New DataView
         Try
-            ImpostaStringaPerConnessione(Estensione, NomeFile, StringaConnessione, "")
+            ImpostaStringaPerConnessione(Estensione, NomeFileScelto, StringaConnessione, "")
             Conn.ConnectionString = StringaConnessione
             Conn.Open()
             TabSchema = Conn.GetSchema("Tables")
