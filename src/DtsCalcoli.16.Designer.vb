@@ -1667,6 +1667,60 @@ Partial Public Class DtsCalcoli
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Property EtiImp07() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tableStipendioMese.EtiImp07Column),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("Il valore della colonna 'EtiImp07' nella tabella 'StipendioMese' è DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableStipendioMese.EtiImp07Column) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Function IsEtiImp07Null() As Boolean
+            Return Me.IsNull(Me.tableStipendioMese.EtiImp07Column)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Sub SetEtiImp07Null()
+            Me(Me.tableStipendioMese.EtiImp07Column) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Property Imp07() As Decimal
+            Get
+                Try 
+                    Return CType(Me(Me.tableStipendioMese.Imp07Column),Decimal)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("Il valore della colonna 'Imp07' nella tabella 'StipendioMese' è DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableStipendioMese.Imp07Column) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Function IsImp07Null() As Boolean
+            Return Me.IsNull(Me.tableStipendioMese.Imp07Column)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Sub SetImp07Null()
+            Me(Me.tableStipendioMese.Imp07Column) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
         Public Function IsAumentoContrattoNull() As Boolean
             Return Me.IsNull(Me.tableStipendioMese.AumentoContrattoColumn)
         End Function

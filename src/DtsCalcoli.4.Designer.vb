@@ -310,6 +310,10 @@ Partial Public Class DtsCalcoli
         
         Private columnImp06 As Global.System.Data.DataColumn
         
+        Private columnEtiImp07 As Global.System.Data.DataColumn
+        
+        Private columnImp07 As Global.System.Data.DataColumn
+        
         Private columnAumentoContratto As Global.System.Data.DataColumn
         
         Private columnImpTredicesima As Global.System.Data.DataColumn
@@ -538,6 +542,22 @@ Partial Public Class DtsCalcoli
         Public ReadOnly Property Imp06Column() As Global.System.Data.DataColumn
             Get
                 Return Me.columnImp06
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property EtiImp07Column() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnEtiImp07
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property Imp07Column() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnImp07
             End Get
         End Property
         

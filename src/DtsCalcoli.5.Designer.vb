@@ -412,6 +412,8 @@ Partial Public Class DtsCalcoli
             Me.columnAdpersonam = MyBase.Columns("Adpersonam")
             Me.columnEtiImp06 = MyBase.Columns("EtiImp06")
             Me.columnImp06 = MyBase.Columns("Imp06")
+            Me.columnEtiImp07 = MyBase.Columns("EtiImp07")
+            Me.columnImp07 = MyBase.Columns("Imp07")
             Me.columnAumentoContratto = MyBase.Columns("AumentoContratto")
             Me.columnImpTredicesima = MyBase.Columns("ImpTredicesima")
             Me.columnTotaleImpStipendio = MyBase.Columns("TotaleImpStipendio")

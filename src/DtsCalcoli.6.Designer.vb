@@ -122,6 +122,10 @@ Partial Public Class DtsCalcoli
             MyBase.Columns.Add(Me.columnIrpefLordo)
             Me.columnIrpef = New Global.System.Data.DataColumn("Irpef", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnIrpef)
+            Me.columnEtiImp07 = New Global.System.Data.DataColumn("EtiImp07", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnEtiImp07)
+            Me.columnImp07 = New Global.System.Data.DataColumn("Imp07", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnImp07)
             Me.columnCodiceLavoratore.MaxLength = 7
             Me.columnImpRiduz02.Caption = "ImpRidur01"
             Me.columnRitTesStipendi.Caption = "TotaleStipendi"

@@ -74,6 +74,8 @@ Partial Public Class FrmResoconti
             EtiImp03.DataBindings.Add("Text", VbAvvioCarriera.DsCalcoli.Tables("StipendioMese"), "EtiImp03", True, DataSourceUpdateMode.OnValidation, Nothing, "N2")
             EtiImp06.DataBindings.Add("Text", VbAvvioCarriera.DsCalcoli.Tables("StipendioMese"), "EtiImp06", True, DataSourceUpdateMode.OnValidation, Nothing, "N2")
             Imp06.DataBindings.Add("Text", VbAvvioCarriera.DsCalcoli.Tables("StipendioMese"), "Imp06", True, DataSourceUpdateMode.OnValidation, Nothing, "N2")
+            EtiImp07.DataBindings.Add("Text", VbAvvioCarriera.DsCalcoli.Tables("StipendioMese"), "EtiImp07", True, DataSourceUpdateMode.OnValidation, Nothing, "N2")
+            Imp07.DataBindings.Add("Text", VbAvvioCarriera.DsCalcoli.Tables("StipendioMese"), "Imp07", True, DataSourceUpdateMode.OnValidation, Nothing, "N2")
             EtiStipImpTredicesima.DataBindings.Add("Text", VbAvvioCarriera.DsCalcoli.Tables("StipendioMese"), "ImpTredicesima", True, DataSourceUpdateMode.OnValidation, Nothing, "N2")
             EtiTotaleImpStipendio.DataBindings.Add("Text", VbAvvioCarriera.DsCalcoli.Tables("StipendioMese"), "TotaleImpStipendio", True, DataSourceUpdateMode.OnValidation, Nothing, "N2")
 

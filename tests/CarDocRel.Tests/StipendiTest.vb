@@ -9,7 +9,7 @@ Public Class StipendiTest
     ''' validi dal 1997/98 al 2001/02 e richiesta di ricostruzione il 1/10/2001, salvato e letto
     ''' come dalla scelta del dipendente.
     ''' </summary>
-    Private Sub DocenteConCarriera(ByVal Codice As String)
+    Private Sub DocenteConCarriera(ByVal Codice As String, Optional ByVal PrimoAnno As Integer = 1997, Optional ByVal DataRichiesta As Date = #10/1/2001#)
         AvviaSuArchivi()
         C_Anagrafe = New ClsAnagrafe
         C_Anagrafe.CodiceDipende = Codice
@@ -17,7 +17,7 @@ Public Class StipendiTest
         C_Anagrafe.Nome = "Anna"
         C_Anagrafe.Carriera.CodiceMansioneImmissione = 25
         Assert.True(SalvaDipende(Codice, "", 0))
-        For Anno As Integer = 1997 To 2001
+        For Anno As Integer = PrimoAnno To PrimoAnno + 4
             Dim Riga As DataRow = DsArchivi.DatiUtiliPreruoloReligione.NewRow
             Riga("CodiceLavoratore") = Codice
             Riga("CodiceAnno") = Anno
@@ -30,7 +30,7 @@ Public Class StipendiTest
             Riga("OrarioSvolto") = 18
             DsArchivi.DatiUtiliPreruoloReligione.Rows.Add(Riga)
         Next
-        DsArchivi.DateCarriera.Rows.Add(Codice, #10/1/2001#, 170, True)
+        DsArchivi.DateCarriera.Rows.Add(Codice, DataRichiesta, 170, True)
         Assert.True(SalvaDipende(Codice, "", 0))
         Assert.True(LeggeDipende(Codice))
     End Sub
@@ -197,6 +197,21 @@ Public Class StipendiTest
             Assert.Equal(0D, CDec(Mese("Irpef")))
             Assert.Empty(Risposte.Testi)
         End Using
+    End Sub
+
+    <Fact>
+    Public Sub MesePrimaDel1996ConLaFunzione()
+        ' carriera ricostruita nel 1994: fino al 1995 lo stipendio del mese comprende la funzione
+        DocenteConCarriera("RS005", 1988, #10/1/1994#)
+        C_Anagrafe.MeseCalcoloStipendio = 3
+        C_Anagrafe.AnnoCalcoloStipendio = 1995
+        Using Risposte As New Messaggi
+            CarDocRel.My.MyProject.Forms.MdiInizio.CalcolaStipendiCarriera()
+            Assert.Empty(Risposte.Testi)
+        End Using
+        Dim Mese As DataRow = DsCalcoli.StipendioMese.Rows(0)
+        Assert.Equal("Funzione", Mese("EtiImp07"))
+        Assert.True(CDec(Mese("Imp07")) > 0)
     End Sub
 
 End Class
