@@ -290,6 +290,9 @@ Public Class FrmDatiUtiliPreruoloReligione
 
 
         Try
+            ' Mono non riporta nella riga, alla fine della modifica, i controlli legati che non hanno
+            ' avuto il fuoco (.NET sì): Valido Carriera lo spunta il codice dai giorni
+            CKValidoCarriera.DataBindings("Checked").WriteValue()
             ' EndEdit commits the pending edit to the DataRow. Without it the adapter would not
             ' see the values typed in the fields.
             BdsDatiUtiliPreRuolo.EndEdit()
@@ -416,6 +419,16 @@ Public Class FrmDatiUtiliPreruoloReligione
             CmdElimina.Enabled = True
         End If
     End Sub
+    ''' <summary>
+    ''' Mono non solleva RowHeaderMouseClick e non porta la riga corrente su quella dell'intestazione
+    ''' cliccata (.NET sì): lo si fa qui dal clic sulla griglia
+    ''' </summary>
+    Private Sub GrdDatiUtiliPreruolo_MouseClick(sender As Object, e As MouseEventArgs) Handles GrdDatiUtiliPreruolo.MouseClick
+        Dim Punto As DataGridView.HitTestInfo = GrdDatiUtiliPreruolo.HitTest(e.X, e.Y)
+        If Punto.Type <> DataGridViewHitTestType.RowHeader Then Exit Sub
+        BdsDatiUtiliPreRuolo.Position = Punto.RowIndex
+        GrdDatiUtiliPreruolo_RowHeaderMouseClick(sender, Nothing)
+    End Sub
 #Region "Ausiliarie"
     Private Sub AggiungiNuovo()
         Try
@@ -423,6 +436,8 @@ Public Class FrmDatiUtiliPreruoloReligione
             ' exists at a time.
             BdsDatiUtiliPreRuolo.CancelEdit()
             BdsDatiUtiliPreRuolo.AddNew()
+            ' Mono non porta la posizione sulla riga aggiunta (.NET sì): nella vista è l'ultima
+            BdsDatiUtiliPreRuolo.Position = BdsDatiUtiliPreRuolo.Count - 1
             CmdElimina.Enabled = False
             ' Nuovo stays disabled until a save or Annulla turns it back on.
             CmdNuovo.Enabled = False
@@ -555,6 +570,10 @@ Public Class FrmDatiUtiliPreruoloReligione
                 ' is, for example #9/01/2010#. This keeps only rows whose whole period falls
                 ' inside the chosen school year.
                 Filtro = "codicelavoratore like '" & CodiceLavoratore & "' and C_DataInizio >= #" & DatainizioAnnoscolastico.ToString("M/dd/yyyy") & "# and C_DataFine <= #" & DataFineAnnoScolastico.ToString("M/dd/yyyy") & "#"
+                ' Mono, quando il filtro accorcia la lista, rilegge la riga corrente prima di
+                ' riportarvi la posizione (.NET no) e lascia griglia e campi fermi: si parte dalla
+                ' prima riga
+                BdsDatiUtiliPreRuolo.Position = 0
             End If
         End If
 

@@ -27,7 +27,9 @@ Public Class FrmRiepioloServiziPreruolo
         Try
             BdsDate.DataSource = VbAvvioCarriera.DsCalcoli.DateServizi.DefaultView
             ' On equal dates, rows with the higher Tipo come first.
-            BdsDate.Sort = "Datacorrente ASC, Tipo DESC"
+            ' Il BindingSource di Mono rifiuta l'ordine su due colonne (ArgumentException): lo si dà
+            ' alla vista che fa da sorgente
+            VbAvvioCarriera.DsCalcoli.DateServizi.DefaultView.Sort = "Datacorrente ASC, Tipo DESC"
 
 
             BdnAnniScolastici.ComboBox.DisplayMember = "Annoscolastico"

@@ -52,6 +52,9 @@ Public Class FrmServiziPreuroloReligione
     Private Sub BdsServiziPreRuoloReligione_CambiaPosizione(sender As Object, e As EventArgs)
         Dim Annoscolastico As String = Nothing
         Dim CodiceAnno As String = Nothing
+        ' .NET trattiene l'eccezione che la riga nuova, senza DataInizio, dà qui; Mono la lascia
+        ' uscire dal cambio di posizione: la riga nuova lascia le etichette come sono
+        If BdsServiziPreRuoloReligione.Current IsNot Nothing AndAlso IsDBNull(BdsServiziPreRuoloReligione.Current("DataInizio")) Then Exit Sub
         If BdsServiziPreRuoloReligione.Count > 0 And BdsServiziPreRuoloReligione.Position >= 0 Then
             Dim C_Contratto = BdsServiziPreRuoloReligione.Current
             Dim DataInizio As Date = C_Contratto("DataInizio")
@@ -100,8 +103,10 @@ Public Class FrmServiziPreuroloReligione
         GrdServiziPreruoloReligione.AutoGenerateColumns = False
         GrdServiziPreruoloReligione.DataSource = BdsServiziPreRuoloReligione
 
-        MtxtDataIniziale.DataBindings.Add("Text", BdsServiziPreRuoloReligione, "DataInizio")
-        MtxtDataFinale.DataBindings.Add("Text", BdsServiziPreRuoloReligione, "DataFine")
+        ' Con Mono la data legata senza formato (con l'ora) si scompone nella maschera 00/00/0000:
+        ' si lega la data breve, come la maschera la mostra con .NET
+        MtxtDataIniziale.DataBindings.Add("Text", BdsServiziPreRuoloReligione, "DataInizio", True, DataSourceUpdateMode.OnValidation, Nothing, "d")
+        MtxtDataFinale.DataBindings.Add("Text", BdsServiziPreRuoloReligione, "DataFine", True, DataSourceUpdateMode.OnValidation, Nothing, "d")
 
         MTxtOrarioSvolto.DataBindings.Add("Text", BdsServiziPreRuoloReligione, "OrarioSvolto")
         CkPossessoTitoloPerInsegnare.DataBindings.Add("Checked", BdsServiziPreRuoloReligione, "PossessoTitolo")
@@ -337,8 +342,13 @@ Public Class FrmServiziPreuroloReligione
         End Try
 
         Try
+            ' Mono non riporta nella riga, alla fine della modifica, i controlli legati che non hanno
+            ' avuto il fuoco (.NET sì): il Possesso Titolo che AggiungiNuovo spunta, e le etichette
+            ' Anni, Mesi e Giorni, che si ricalcolano dalle date dopo EndEdit
+            CkPossessoTitoloPerInsegnare.DataBindings("Checked").WriteValue()
             ' EndEdit pushes bound control values into the row before the adapter sends changes.
             BdsServiziPreRuoloReligione.EndEdit()
+            AggiornaAnniMesiPreruolo(C_Anagrafe.CodiceDipende)
             CnArcDip.Open()
             DaServiziPreruoloReligione.Update(DsArchivi, "ServiziPreRuoloReligione")
             ' This marks the saved rows unchanged, so a later Update does not send them again.
@@ -376,6 +386,16 @@ Public Class FrmServiziPreuroloReligione
         If sender.focus Then
             CmdElimina.Enabled = True
         End If
+    End Sub
+    ''' <summary>
+    ''' Mono non solleva RowHeaderMouseClick e non porta la riga corrente su quella dell'intestazione
+    ''' cliccata (.NET sì): lo si fa qui dal clic sulla griglia
+    ''' </summary>
+    Private Sub GrdServiziPreruolo_MouseClick(sender As Object, e As MouseEventArgs) Handles GrdServiziPreruoloReligione.MouseClick
+        Dim Punto As DataGridView.HitTestInfo = GrdServiziPreruoloReligione.HitTest(e.X, e.Y)
+        If Punto.Type <> DataGridViewHitTestType.RowHeader Then Exit Sub
+        BdsServiziPreRuoloReligione.Position = Punto.RowIndex
+        GrdServiziPreruolo_RowHeaderMouseClick(sender, Nothing)
     End Sub
     Private Sub CmdAnnulla_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CmdAnnulla.Click
         BdsServiziPreRuoloReligione.CancelEdit()
@@ -479,6 +499,9 @@ Public Class FrmServiziPreuroloReligione
             ' bounds are written in that order whatever the screen format. Periods crossing either
             ' bound are left out.
             Filtro = "codicelavoratore like '" & CodiceDipe & "' and DataInizio >= #" & DataInizioAnnoscolastico.ToString("M/dd/yyyy") & "# and DataFine <= #" & DataFineAnnoScolastico.ToString("M/dd/yyyy") & "#"
+            ' Mono, quando il filtro accorcia la lista, rilegge la riga corrente prima di riportarvi
+            ' la posizione (.NET no) e lascia griglia e campi fermi: si parte dalla prima riga
+            BdsServiziPreRuoloReligione.Position = 0
         End If
         Try
             BdsServiziPreRuoloReligione.Filter = Filtro
@@ -599,6 +622,8 @@ Public Class FrmServiziPreuroloReligione
                 BdsServiziPreRuoloReligione.CancelEdit()
 
                 BdsServiziPreRuoloReligione.AddNew()
+                ' Mono non porta la posizione sulla riga aggiunta (.NET sì): nella vista è l'ultima
+                BdsServiziPreRuoloReligione.Position = BdsServiziPreRuoloReligione.Count - 1
                 BdsServiziPreRuoloReligione.Current("Codicetiposcuola") = Codicescuola
                 BdsServiziPreRuoloReligione.Current("CodicetipoNomina") = Codicenomina
                 BdsServiziPreRuoloReligione.Current("CodiceMansione") = Codicemansione
