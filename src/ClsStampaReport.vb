@@ -993,7 +993,7 @@ Public Class ClsStampaReport
         NomeColonneCampi(2) = "C_Mansione"
         NomeColonneCampi(3) = "Giorni"
         NomeColonneCampi(4) = "PossessoTitolo"
-        NomeColonneCampi(5) = "ValidoCarriera"
+        NomeColonneCampi(5) = "RagioniStrutturali"
         NomeColonneCampi(6) = "C_ValidoCarriera"
         NomeColonneCampi(7) = "MesiUtili"
         NomeColonneCampi(8) = "CodiceMotivazione"

@@ -331,7 +331,10 @@ Public Class ClsStampaRicostruzione
 
                 PosizioneY = FoglioStampa.PosiYIn + TrasformainCentPollici(278)
                 PosizioneX3 = FoglioStampa.PosiXIn + TrasformainCentPollici(160)
+                ' In Mono la grafica della stampante pone il testo in punti (1/72"), come in StampaTestoCor
+                If e.Graphics.VisibleClipBounds.IsEmpty Then e.Graphics.ScaleTransform(0.72, 0.72)
                 e.Graphics.DrawString("Pagina n." & Riga, Font9B, Brushes.Black, PosizioneX3, PosizioneY)
+                e.Graphics.ResetTransform()
             End If
 
 

@@ -89,6 +89,8 @@ Partial Public Class ClsStampaTabella
             ' ShowDialog blocks until the preview is closed. The preview draws its pages by
             ' raising PrintPage on the handler attached above.
             frmAnteprima.ShowDialog()
+            ' Il riepilogo stipendi gira il foglio del documento campione, comune a tutte le stampe
+            DocumentoCampione.DefaultPageSettings.Landscape = False
 
         Catch ex As System.Exception
             Return False

@@ -262,19 +262,21 @@ Public Class FrmTabelle
         AddHandler StampaTabella.PrintPage, AddressOf StampaTabella_PrintPage
         FinestraStampa.Document = StampaTabella
         FinestraStampa.ShowDialog()
+        ' le impostazioni di pagina sono quelle condivise del documento campione
+        DocumentoCampione.DefaultPageSettings.Landscape = False
     End Sub
 
     Private Sub StampaTabella_PrintPage(ByVal sender As Object, ByVal e As System.Drawing.Printing.PrintPageEventArgs)
         ' Static locals keep their values between PrintPage calls, so the starting row and the
         ' page number carry over from one page to the next. They go back to zero only when the
         ' last page has been printed.
-        Static ComponenteDaStampare As Integer = 1
+        Static ComponenteDaStampare As Integer = -1
         Static NumeroPagina As Integer
 
         Dim TabellaArchivio As String = GrdArchivi.DataSource.ToString
         Dim RigaD As Integer = 0
         Dim RigaA As Integer
-        Dim NumeroDiColonne As Integer = DsCalcoli.Tables(TabellaArchivio).Columns.Count
+        Dim NumeroDiColonne As Integer = DsArchivi.Tables(TabellaArchivio).Columns.Count
         Dim NumeroDiRighe As Integer
         RigaA = GrdArchivi.Rows.Count
         Dim Fontgrid As Font = GrdArchivi.DefaultCellStyle.Font
@@ -301,10 +303,10 @@ Public Class FrmTabelle
         ' reimposto la testa
         testa = ComponenteDaStampare
 
-        For Each DcTabella As DataColumn In DsCalcoli.Tables(TabellaArchivio).Columns
+        For Each DcTabella As DataColumn In DsArchivi.Tables(TabellaArchivio).Columns
             Dim Ordine As Integer = DcTabella.Ordinal
             Dim TitoloColonna As String = DcTabella.ColumnName
-            Dim LunghezzaColonna As Integer = DcTabella.MaxLength
+            Dim LunghezzaColonna As Integer = GrdArchivi.Columns(Ordine).Width
             Dim NomeColonna As String = DcTabella.ColumnName
             Dim FormatCella = New StringFormat
             With DatiTabella(0, Ordine)
@@ -320,7 +322,7 @@ Public Class FrmTabelle
         Try
 
             StampaInizioReport(DatiIntestazione, "Dati carrriera", "", e)
-            StampaCorpoDatiTabelle(DatiTabella, DsCalcoli.ImportiStipendiMensili, testa, e)
+            StampaCorpoDatiTabelle(DatiTabella, DsArchivi.Tables(TabellaArchivio), testa, e)
             StampaNotaBene(NotaBene)
         Catch ex As Exception
             MostraErrore(ex, "Errore nella stampa")
@@ -370,16 +372,16 @@ Public Class FrmTabelle
             End With
 
         Next
-        ' Another page is requested while the saved start row is still below the grid row count
-        ' minus one. Setting HasMorePages makes the print system call this handler again.
-        If ComponenteDaStampare < RigaA - 1 Then
+        ' Another page is requested while the saved start row is still below the table's row
+        ' count minus one. Setting HasMorePages makes the print system call this handler again.
+        If ComponenteDaStampare < DsArchivi.Tables(TabellaArchivio).Rows.Count - 1 Then
 
 
             e.Graphics.DrawString("Pagina n." & NumeroPagina, Fontgrid, Brushes.Black, 100, 20)
             e.HasMorePages = True
         Else
             e.HasMorePages = False
-            ComponenteDaStampare = 0
+            ComponenteDaStampare = -1
             NumeroPagina = 0
         End If
 

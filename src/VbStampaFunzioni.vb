@@ -146,12 +146,17 @@ Module VbStampaFunzioni
     End Function
 
     Friend Function LarghezzaPagina() As Integer
-      LarghezzaPagina = DocumentoCampione.DefaultPageSettings.Bounds.Width
+      ' Il foglio intero, girato se orizzontale, come Bounds in .NET (in Mono Bounds toglie i margini)
+      With DocumentoCampione.DefaultPageSettings
+        LarghezzaPagina = If(.Landscape, .PaperSize.Height, .PaperSize.Width)
+      End With
 
     End Function
 
     Friend Function AltezzaPagina() As Integer
-      AltezzaPagina = DocumentoCampione.DefaultPageSettings.Bounds.Height
+      With DocumentoCampione.DefaultPageSettings
+        AltezzaPagina = If(.Landscape, .PaperSize.Width, .PaperSize.Height)
+      End With
 
     End Function
 
@@ -250,6 +255,11 @@ Module VbStampaFunzioni
 
 
     FormatoTestoImmag.Alignment = TeSt.AllineamentoF
+    ' In Mono la grafica della stampante ha l'area visibile vuota, che nasconde il testo ritagliato sul
+    ' riquadro (qui solo righe intere, senza ritaglio), e pone il testo in punti (1/72") anziche' in
+    ' centesimi di pollice come le linee
+    Dim StampanteMono As Boolean = e.Graphics.VisibleClipBounds.IsEmpty
+    If StampanteMono Then FormatoTestoImmag.FormatFlags = StringFormatFlags.NoClip Or StringFormatFlags.LineLimit
 
     Try
 
@@ -278,7 +288,9 @@ Module VbStampaFunzioni
       ' In Visual Basic a Nothing string compares equal to "", so entries with no Testo draw no
       ' text, while the outline and fill still apply.
       If TeSt.Testo <> "" Then
+               If StampanteMono Then e.Graphics.ScaleTransform(0.72, 0.72)
                e.Graphics.DrawString(TeSt.Testo, TeSt.Font, TeSt.Coloretesto, AreaF, FormatoTestoImmag)
+               If StampanteMono Then e.Graphics.ResetTransform()
       End If
       Return True
     Catch ex As Exception
