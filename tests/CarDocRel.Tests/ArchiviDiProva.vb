@@ -41,4 +41,20 @@ Friend Module ArchiviDiProva
         TabAnniFiltro = DsStipendi.Tables("AnniScolastici").Clone
     End Sub
 
+    ''' <summary>Un anno utile valido del docente: 200 giorni di 18 ore, con il titolo, 12 mesi utili</summary>
+    Friend Sub AnnoUtileValido(ByVal Codice As String, ByVal Anno As Integer)
+        Dim Riga As DataRow = DsArchivi.DatiUtiliPreruoloReligione.NewRow
+        Riga("CodiceLavoratore") = Codice
+        Riga("CodiceAnno") = Anno
+        Riga("CodiceMansione") = 25
+        Riga("CodiceMotivazione") = 120
+        Riga("Giorni") = 200
+        Riga("PossessoTitolo") = True
+        Riga("ValidoCarriera") = True
+        Riga("RagioniStrutturali") = False
+        Riga("MesiUtili") = 12
+        Riga("OrarioSvolto") = 18
+        DsArchivi.DatiUtiliPreruoloReligione.Rows.Add(Riga)
+    End Sub
+
 End Module

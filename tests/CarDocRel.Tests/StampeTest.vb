@@ -26,18 +26,7 @@ Public Class StampeTest
         C_Anagrafe.Carriera.CodiceMansioneImmissione = 25
         Assert.True(SalvaDipende("SP001", "", 0))
         For Anno As Integer = 1997 To 2001
-            Dim Riga As DataRow = DsArchivi.DatiUtiliPreruoloReligione.NewRow
-            Riga("CodiceLavoratore") = "SP001"
-            Riga("CodiceAnno") = Anno
-            Riga("CodiceMansione") = 25
-            Riga("CodiceMotivazione") = 120
-            Riga("Giorni") = 200
-            Riga("PossessoTitolo") = True
-            Riga("ValidoCarriera") = True
-            Riga("RagioniStrutturali") = False
-            Riga("MesiUtili") = 12
-            Riga("OrarioSvolto") = 18
-            DsArchivi.DatiUtiliPreruoloReligione.Rows.Add(Riga)
+            AnnoUtileValido("SP001", Anno)
         Next
         DsArchivi.DateCarriera.Rows.Add("SP001", #10/1/2001#, 170, True)
         Assert.True(SalvaDipende("SP001", "", 0))

@@ -18,17 +18,7 @@ Public Class StipendiTest
         C_Anagrafe.Carriera.CodiceMansioneImmissione = 25
         Assert.True(SalvaDipende(Codice, "", 0))
         For Anno As Integer = PrimoAnno To PrimoAnno + 4
-            Dim Riga As DataRow = DsArchivi.DatiUtiliPreruoloReligione.NewRow
-            Riga("CodiceLavoratore") = Codice
-            Riga("CodiceAnno") = Anno
-            Riga("CodiceMansione") = 25
-            Riga("Giorni") = 200
-            Riga("PossessoTitolo") = True
-            Riga("ValidoCarriera") = True
-            Riga("RagioniStrutturali") = False
-            Riga("MesiUtili") = 12
-            Riga("OrarioSvolto") = 18
-            DsArchivi.DatiUtiliPreruoloReligione.Rows.Add(Riga)
+            AnnoUtileValido(Codice, Anno)
         Next
         DsArchivi.DateCarriera.Rows.Add(Codice, DataRichiesta, 170, True)
         Assert.True(SalvaDipende(Codice, "", 0))
