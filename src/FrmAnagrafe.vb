@@ -283,7 +283,10 @@ Public Class FrmAnagrafe
     End Sub
     '
     '
-    Private Sub Valore_Cambiato(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MTxtOrarioSvolto.TextChanged, CmbTipoMansione.TextChanged, CmbComune.TextChanged, MtxtDataRichiestaRicostruzioneCarriera.TextChanged, MtxtDataImmissioneEconomica.TextChanged, MtxtDataImmissioneGiuridica.TextChanged, MtxtDataNascita.TextChanged, TxtSesso.TextChanged, TxtNome.TextChanged, TxtCognome.TextChanged, CmbAnnoStipendio.TextChanged, CmbMeseStipendio.TextChanged
+    ' Mono non solleva TextChanged quando la scelta col mouse dalla lista parte da una casella senza
+    ' scelta: SelectionChangeCommitted, sollevato solo dalle scelte dell'utente, la registra
+    Private Sub Valore_Cambiato(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MTxtOrarioSvolto.TextChanged, CmbTipoMansione.TextChanged, CmbComune.TextChanged, MtxtDataRichiestaRicostruzioneCarriera.TextChanged, MtxtDataImmissioneEconomica.TextChanged, MtxtDataImmissioneGiuridica.TextChanged, MtxtDataNascita.TextChanged, TxtSesso.TextChanged, TxtNome.TextChanged, TxtCognome.TextChanged, CmbAnnoStipendio.TextChanged, CmbMeseStipendio.TextChanged,
+        CmbTipoMansione.SelectionChangeCommitted, CmbComune.SelectionChangeCommitted, CmbAnnoStipendio.SelectionChangeCommitted, CmbMeseStipendio.SelectionChangeCommitted
         Dim Supporto As String
 
         ' Changes made in code, such as AggiornaControlli filling the boxes, must not be written

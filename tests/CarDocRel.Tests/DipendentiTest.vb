@@ -89,4 +89,33 @@ Public Class DipendentiTest
         Assert.Null(DsArchivi.Anagrafe.Rows.Find("RC004"))
     End Sub
 
+    ''' <summary>
+    ''' Un docente nuovo: cognome scritto e mansione IRC-P scelta col mouse dalla lista, come la
+    ''' sceglie Mono (la riga sotto il puntatore al rilascio del pulsante); Salva docente la registra
+    ''' </summary>
+    <Fact>
+    Public Sub MansioneSceltaDallaListaArrivaAllaRigaSalvata()
+        AvviaSuArchivi()
+        C_Anagrafe = New ClsAnagrafe
+        Dim Privato As Reflection.BindingFlags = Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance
+        Using Maschera As New FrmAnagrafe
+            Maschera.Show()
+            Application.DoEvents()
+            Maschera.TxtCognome.Focus()
+            Maschera.TxtCognome.Text = "Bianchi"
+            Dim Mansione As ComboBox = Maschera.CmbTipoMansione
+            Mansione.Focus()
+            Mansione.DroppedDown = True
+            Dim Lista As Control = CType(GetType(ComboBox).GetField("listbox_ctrl", Privato).GetValue(Mansione), Control)
+            Assert.Equal("IRC-P  Religione infanzia e primaria", Mansione.GetItemText(Mansione.Items(0)))
+            Lista.GetType().GetMethod("OnMouseUp", Privato).Invoke(Lista, {New MouseEventArgs(MouseButtons.Left, 1, 5, Mansione.ItemHeight \ 2, 0)})
+            Assert.Equal(0, Mansione.SelectedIndex)
+        End Using
+        Assert.True(SalvaDipende(C_Anagrafe.CodiceDipende, "", 0))
+        RicaricaArchivio()
+        Dim Riga As DataRow = DsArchivi.Anagrafe.Rows.Find("NESSUNO")
+        Assert.Equal("Bianchi", Riga("Cognome"))
+        Assert.Equal(26, CInt(Riga("CodiceMansioneImmissione")))
+    End Sub
+
 End Class
