@@ -141,9 +141,11 @@ Public Class FrmTabelle
             ElseIf TabControl1.SelectedIndex = 1 Then
                 TabellaNascita = GrdCalcoli.DataSource.ToString
                 NomeArchivioIndirizzi = Cartella & "\" & TabellaNascita & " " & Data1.ToOADate.ToString
+                DsCalcoli.Tables(TabellaNascita).WriteXml(NomeArchivioIndirizzi, True)
             ElseIf TabControl1.SelectedIndex = 2 Then
-                TabellaNascita = GrdArchivi.DataSource
+                TabellaNascita = GrdArchivi.DataSource.ToString
                 NomeArchivioIndirizziPrecedenti = Cartella & "\" & TabellaNascita & " " & Data1.ToOADate.ToString
+                DsArchivi.Tables(TabellaNascita).WriteXml(NomeArchivioIndirizziPrecedenti, True)
             ElseIf TabControl1.SelectedIndex = 3 Then
                 TabellaNascita = GrdPensione.DataSource
                 NomeArchivioLavoro = Cartella & "\" & TabellaNascita & " " & Data1.ToOADate.ToString

@@ -182,23 +182,32 @@ Public Class BackupTest
         End Using
     End Sub
 
+    ''' <summary>Il file scritto da Esporta ha le righe della tabella del suo data set (colonne non calcolate)</summary>
+    Private Shared Sub FileConLeRighe(ByVal Tabella As DataTable)
+        Dim Letta As DataSet = Tabella.DataSet.Clone
+        Letta.ReadXml(Path.Combine(CartellaArchivi, Tabella.TableName & " " & Today.ToOADate.ToString))
+        Dim Colonne() As String = Tabella.Columns.Cast(Of DataColumn).Where(Function(c) c.Expression = "").Select(Function(c) c.ColumnName).ToArray
+        Dim Valori As Func(Of DataTable, IEnumerable(Of Object())) = Function(t) t.Rows.Cast(Of DataRow).Select(Function(r) Colonne.Select(Function(c) r(c)).ToArray)
+        Assert.NotEmpty(Tabella.Rows)
+        Assert.Equal(Valori(Tabella), Valori(Letta.Tables(Tabella.TableName)))
+    End Sub
+
     <Fact>
-    Public Sub TabelleEsportaInXmlLaTabellaStipendiScelta()
+    Public Sub TabelleEsportaInXmlLaTabellaScelta()
         AvviaSuArchivi()
+        DocenteConServizi("RB001", "Bianchi")
         Using Risposte As New Messaggi, Scelte As New Dialoghi, Tabelle As New FrmTabelle
             Tabelle.Show()
             Tabelle.TabControl1.SelectedIndex = 4
             Tabelle.LstDsStipendi.SelectedItem = "Stipendi"
             Tabelle.CmdEsportaArchivio.PerformClick()
+            Tabelle.TabControl1.SelectedIndex = 2
+            Tabelle.LstDsArchivi.SelectedItem = "Anagrafe"
+            Tabelle.CmdEsportaArchivio.PerformClick()
             Assert.Empty(Risposte.Testi)
         End Using
-
-        Dim Letta As DataSet = DsStipendi.Clone
-        Letta.ReadXml(Path.Combine(CartellaArchivi, "Stipendi " & Today.ToOADate.ToString))
-        Dim Stipendi As DataTable = DsStipendi.Tables("Stipendi")
-        Assert.NotEmpty(Stipendi.Rows)
-        Assert.Equal(Stipendi.Rows.Cast(Of DataRow).Select(Function(r) r.ItemArray),
-                     Letta.Tables("Stipendi").Rows.Cast(Of DataRow).Select(Function(r) r.ItemArray))
+        FileConLeRighe(DsStipendi.Tables("Stipendi"))
+        FileConLeRighe(DsArchivi.Anagrafe)
     End Sub
 
 End Class
