@@ -578,11 +578,13 @@ Public Class FrmServiziPreuroloReligione
         If sender.focused = False Then
             Exit Sub
         End If
-        ' The BindingSource filter is the services table's DefaultView filter, so ToTable gives
-        ' the rows as shown, in the same order. The totals view gets the same filter text.
+        ' The BindingSource filter is the services table's DefaultView filter, so a view with its
+        ' filter and order gives the rows as shown, without the blank row that AddNew leaves pending
+        ' in DefaultView. The totals view gets the same filter text.
         Dim FiltroTabella As String = BdsServiziPreRuoloReligione.Filter
         VbAvvioCarriera.DsCalcoli.AnniPreruoloReligione.DefaultView.RowFilter = FiltroTabella
-        Dim tabe As DataTable = VbAvvioCarriera.DsArchivi.ServiziPreruoloReligione.DefaultView.ToTable
+        Dim Vista As DataView = VbAvvioCarriera.DsArchivi.ServiziPreruoloReligione.DefaultView
+        Dim tabe As DataTable = New DataView(Vista.Table, Vista.RowFilter, Vista.Sort, DataViewRowState.CurrentRows).ToTable
         Dim MyStampaTabella As New ClsStampaTabella
         MyStampaTabella.TabellaDati = tabe
         MyStampaTabella.Nometabella = "ServiziPreruoloReligione"

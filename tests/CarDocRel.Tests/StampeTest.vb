@@ -133,6 +133,35 @@ Public Class StampeTest
         End Using
     End Sub
 
+    ''' <summary>
+    ''' Docente senza servizi: la maschera si apre sulla riga nuova vuota, la stampa ha l'intestazione
+    ''' del docente e nessuna riga, e la riga nuova resta per il primo servizio
+    ''' </summary>
+    <Fact>
+    Public Sub StampaDeiServiziDiUnDocenteSenzaServizi()
+        AvviaSuArchivi()
+        C_Anagrafe = New ClsAnagrafe
+        C_Anagrafe.CodiceDipende = "SP002"
+        C_Anagrafe.Cognome = "Verdi"
+        C_Anagrafe.Nome = "Anna"
+        C_Anagrafe.Carriera.CodiceMansioneImmissione = 25
+        Assert.True(SalvaDipende("SP002", "", 0))
+        Assert.True(ImpostaDocumentoCampione())
+        Using F As New FrmServiziPreuroloReligione
+            F.Show()
+            Application.DoEvents()
+            Dim A As Anteprima = Stampa(F.CmdStampa)
+            Assert.Equal(1, A.Pagine)
+            Assert.Contains("Servizi Preruolo", A.Testo)
+            Assert.Contains("Verdi Anna", A.Testo)
+            ' la mansione compare solo nell'intestazione
+            Assert.Equal(1, Conta(A.Testo, "Religione scuola secondaria"))
+            Assert.Equal(1, DsArchivi.ServiziPreruoloReligione.DefaultView.Count)
+            Assert.Empty(DsArchivi.ServiziPreruoloReligione.Rows)
+            F.Close()
+        End Using
+    End Sub
+
     <Fact>
     Public Sub StampeDellaCarrieraEDellaRicostruzioneInTrePagine()
         DocenteConCarriera()
