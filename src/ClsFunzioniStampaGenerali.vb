@@ -70,12 +70,12 @@ Public Class ClsFunzioniStampaGenerali
         End Function
 
         ''' <summary>
-        ''' The test is on AltezzaF, not Altezza. With AltezzaF at 0 the box takes the computed row
-        ''' height and Altezza is ignored. Width is always Larghezza.
+        ''' The test is on Altezza. With Altezza at 0 the box takes the computed row
+        ''' height. Width is always Larghezza.
         ''' </summary>
         Friend Function Dimensioni() As System.Drawing.Size
             Dim PriDim As System.Drawing.Size
-            If AltezzaF = 0 Then
+            If Altezza = 0 Then
                 PriDim.Height = AltezzaRiga()
             Else
                 PriDim.Height = Altezza
@@ -85,7 +85,7 @@ Public Class ClsFunzioniStampaGenerali
         End Function
 
         ''' <summary>
-        ''' Same AltezzaF rule as Dimensioni. This size bounds the text, while Dimensioni bounds the
+        ''' Same rule as Dimensioni, applied to AltezzaF. This size bounds the text, while Dimensioni bounds the
         ''' box.
         ''' </summary>
         Friend Function DimensioniF() As System.Drawing.Size
@@ -203,7 +203,7 @@ Public Class ClsFunzioniStampaGenerali
         End Function
 
         Friend Function LimiteStampaInferiore() As Integer
-            LimiteStampaInferiore = AltezzaPagina() - MargineInferiore()
+            LimiteStampaInferiore = AltezzaPagina() - MargineInferiore() - CInt(DocumentoCampione.DefaultPageSettings.HardMarginY)
         End Function
 
         Friend Function PosiXIn() As Integer
@@ -219,7 +219,7 @@ Public Class ClsFunzioniStampaGenerali
         End Function
 
         ''' <summary>
-        ''' Equals page height minus bottom margin minus HardMarginY, so it ends HardMarginY above
+        ''' Equals page height minus bottom margin minus HardMarginY, so it matches
         ''' LimiteStampaInferiore. With no hard margin on A4 it gives 1130.
         ''' </summary>
         Friend Function PosiYFin() As Integer
@@ -298,6 +298,9 @@ Public Class ClsFunzioniStampaGenerali
             ' item.
             MostraErrore(ex,"Stampa")
             Return False
+        Finally
+            StringAllineamento.Dispose()
+            StringAllineamentoR.Dispose()
         End Try
     End Function
 
@@ -345,6 +348,7 @@ Public Class ClsFunzioniStampaGenerali
                 ppvd.PrintPreviewControl.Columns = 2
 
                 ppvd.ShowDialog()
+                ppvd.Dispose()
             End If
         Catch ex As Exception
             ' Any exception, whatever its cause, is shown as this printer access message.
