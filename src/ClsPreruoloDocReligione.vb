@@ -46,16 +46,16 @@ Public Class ClsPreruoloDocReligione
 
                     giorni = RigaPreruolo("Giorni")
                     OreSvolte = 0
-                    ' Hours are carried to the total only when this single period is longer than
-                    ' 180 days. Otherwise the year shows 0 hours.
-                    If giorni > 180 Then
-                        OreSvolte = RigaPreruolo("OrarioSvolto")
-                    End If
                     Filtro = "codicelavoratore like '" & CodiceLavoratore & "' and CodiceAnno = '" & CodiceAnno & "'"
 
                     ' The days are summed over all periods of the worker in that year, not just
                     ' this row.
                     giorni = VbAvvioCarriera.DsCalcoli.Tables.Item("AnniPreruoloreligione").Compute("Sum (giorni)", Filtro)
+                    ' Hours are carried to the total only when the days summed over the year are
+                    ' more than 180. Otherwise the year shows 0 hours.
+                    If giorni > 180 Then
+                        OreSvolte = RigaPreruolo("OrarioSvolto")
+                    End If
                     If giorni > 0 Then
                         Dim RiTotale As DataRow = VbAvvioCarriera.DsCalcoli.Tables.Item("AnniPreruoloreligioneTotale").NewRow
                         RiTotale.Item("CodiceLavoratore") = CodiceDipende
@@ -189,6 +189,7 @@ Public Class ClsPreruoloDocReligione
     Private Function AggiornaPeriodiAnno(ByVal TabellaServizi As DataTable, ByVal DvDateServizi As DataView) As Boolean
         Dim CodiceDipende As String = VbAvvioCarriera.C_Anagrafe.CodiceDipende
         Dim CodiceMansione As Integer = VbAvvioCarriera.C_Anagrafe.Carriera.CodiceMansioneImmissione
+        If TabellaServizi.Rows.Count = 0 Then Return True
         Dim DataInizioTotale As Date = TabellaServizi.Compute("MIN(DataInizio)", "")
         Dim DataFineTotale As Date = TabellaServizi.Compute("MAX(DataFine)", "")
 

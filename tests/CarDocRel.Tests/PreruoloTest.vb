@@ -143,9 +143,20 @@ Public Class PreruoloTest
                       "2017 09/12/2017-06/30/2018 289 18",
                       "2018 10/01/2018-12/31/2018 90 18", "2018 01/15/2019-06/30/2019 166 18",
                       "2019 09/12/2019-02/28/2020 167 18"}, Periodi())
-        ' l'orario dell'anno viene dal periodo più breve, e solo se supera i 180 giorni
-        Assert.Equal({"2015 286 18", "2016 288 0", "2017 289 18", "2018 256 0", "2019 167 0"}, Totali())
+        ' l'orario dell'anno viene dal periodo più breve, e solo se i giorni dell'anno superano i 180
+        Assert.Equal({"2015 286 18", "2016 288 18", "2017 289 18", "2018 256 18", "2019 167 0"}, Totali())
         Assert.Equal(14, DsCalcoli.DateServizi.Rows.Count)
+    End Sub
+
+    <Fact>
+    Public Sub ValutaAnniPreruoloDiUnDocenteSenzaServizi()
+        AvviaSuArchivi()
+        NuovoDocente()
+        Using Risposte As New Messaggi
+            Assert.True(New ClsPreruoloDocReligione().ValutaAnniPreruoloReligione(Codice))
+            Assert.Empty(Risposte.Testi)
+        End Using
+        Assert.Empty(Totali())
     End Sub
 
     <Fact>
@@ -157,7 +168,7 @@ Public Class PreruoloTest
         Dim Calcolo As New ClsPreruoloDocReligione
         Assert.True(Calcolo.ValutaAnniPreruoloReligione(Codice))
         Assert.Equal({"2020 09/01/2020-01/31/2021 150 18", "2020 02/01/2021-06/30/2021 150 36", "2020 07/01/2021-08/31/2021 60 18"}, Periodi())
-        Assert.Equal({"2020 360 0"}, Totali())
+        Assert.Equal({"2020 360 18"}, Totali())
         Assert.Equal(False, DsCalcoli.AnniPreruoloReligione.Select("DataInizio = #7/1/2021#").Single()("PossessoTitolo"))
         Assert.Equal(True, DsCalcoli.AnniPreruoloReligioneTotale.Rows(0)("PossessoTitolo"))
     End Sub
