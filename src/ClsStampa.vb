@@ -116,6 +116,7 @@ Public Class ClsStampa
              ) As Boolean
         For J As Integer = 1 To 40
             StampaTestoCor(DatiStampa, e)
+            DatiStampa.PosiY = DatiStampa.PosiY + DatiStampa.AltezzaRiga()
         Next
     End Function
     ''' <summary>
@@ -222,6 +223,7 @@ Public Class ClsStampa
             'La basa dell'area è determinata dalle linee orizzontali di intestazione
             TestoF = New Font("Arial", 9, FontStyle.Regular)
             Dim passo As Integer = TestoF.Height
+            TestoF.Dispose()
 
             RigheMax = CInt((Dfin(2).PosiY - Dfin(1).PosiY) / passo)
 
@@ -264,6 +266,7 @@ Public Class ClsStampa
                     StampaTestoCor(DatiFin1, e)
                 End If
             Next
+            Return True
         Catch ex As Exception
             MostraErrore(ex, "Stampa Tabella")
         End Try
