@@ -160,12 +160,18 @@ Public Class ClsStampaDataGridView
 
             Dim r As Rectangle = New Rectangle(CurrentOrigin.X, CurrentOrigin.Y, column.HeaderCell.Size.Width, column.HeaderCell.Size.Height)
 
-            gr.Graphics.FillRectangle(New SolidBrush(DataGridView.ColumnHeadersDefaultCellStyle.BackColor), r)
+            Using br As New SolidBrush(DataGridView.ColumnHeadersDefaultCellStyle.BackColor)
+                gr.Graphics.FillRectangle(br, r)
+            End Using
 
-            gr.Graphics.DrawRectangle(New Pen(DataGridView.GridColor), r)
+            Using pn As New Pen(DataGridView.GridColor)
+                gr.Graphics.DrawRectangle(pn, r)
+            End Using
 
             Dim s As String = column.HeaderText
-            gr.Graphics.DrawString(s, fnt, New SolidBrush(DataGridView.ColumnHeadersDefaultCellStyle.ForeColor), r, sf)
+            Using br As New SolidBrush(DataGridView.ColumnHeadersDefaultCellStyle.ForeColor)
+                gr.Graphics.DrawString(s, fnt, br, r, sf)
+            End Using
 
             CurrentOrigin = New Point(CurrentOrigin.X + column.HeaderCell.Size.Width, CurrentOrigin.Y)
 
@@ -281,9 +287,13 @@ Public Class ClsStampaDataGridView
                     backColor = cell.Style.BackColor
                 End If
 
-                gr.FillRectangle(New SolidBrush(backColor), cx)
+                Using br As New SolidBrush(backColor)
+                    gr.FillRectangle(br, cx)
+                End Using
 
-                gr.DrawRectangle(New Pen(DataGridView.GridColor), cx)
+                Using pn As New Pen(DataGridView.GridColor)
+                    gr.DrawRectangle(pn, cx)
+                End Using
 
                 fnt = DataGridView.DefaultCellStyle.Font
 
@@ -324,7 +334,9 @@ Public Class ClsStampaDataGridView
                 ' Throws if a cell's FormattedValue is Nothing.
                 s = cell.FormattedValue.ToString
 
-                gr.DrawString(s, fnt, New SolidBrush(foreColor), cx, sf)
+                Using br As New SolidBrush(foreColor)
+                    gr.DrawString(s, fnt, br, cx, sf)
+                End Using
 
                 CurrentOrigin = New Point(CurrentOrigin.X + cell.Size.Width, CurrentOrigin.Y)
 
@@ -353,16 +365,16 @@ Public Class ClsStampaDataGridView
         ' The limit is the page height minus the top margin while y starts at the top margin, so a
         ' gap the size of the top margin is kept at the bottom; Margins.Bottom is not read.
         ' Example: height 1100 and top 100 give a limit of 1000, with y starting at 100 plus
-        ' RowHeadersWidth.
+        ' ColumnHeadersHeight.
         altezzaAreaStampa = Formato.Bounds.Height - OrigineY
         altezzaRiga = 0
         r = RigaIniziale
 
-        y += DataGridView.RowHeadersWidth
+        y += DataGridView.ColumnHeadersHeight
 
-        ' Index Rows.Count - 1 is never measured; when the rows before it fit, r stops there and
-        ' that last row is printed with no height check.
-        Do While r < DataGridView.Rows.Count - 1
+        ' Every row up to Rows.Count - 1 is measured; when all of them fit, r is brought back to
+        ' Rows.Count - 1 after the loop.
+        Do While r < DataGridView.Rows.Count
 
             rw = DataGridView.Rows(r)
             altezzaRiga = rw.Height
@@ -378,6 +390,10 @@ Public Class ClsStampaDataGridView
             r = r + 1
 
         Loop
+
+        If r > DataGridView.Rows.Count - 1 Then
+            r = DataGridView.Rows.Count - 1
+        End If
 
         ' StampaPagina prints RigaIniziale through RigaIniziale + Numerorighe inclusive, that is
         ' Numerorighe + 1 rows. Example: start 0, row 5 crosses the limit, r = 4, Numerorighe = 4,
@@ -435,9 +451,13 @@ Public Class ClsStampaDataGridView
                         backColor = cell.Style.BackColor
                     End If
 
-                    gr.Graphics.FillRectangle(New SolidBrush(backColor), cx)
+                    Using br As New SolidBrush(backColor)
+                        gr.Graphics.FillRectangle(br, cx)
+                    End Using
 
-                    gr.Graphics.DrawRectangle(New Pen(.DataGridView.GridColor), cx)
+                    Using pn As New Pen(.DataGridView.GridColor)
+                        gr.Graphics.DrawRectangle(pn, cx)
+                    End Using
 
                     fnt = .DataGridView.DefaultCellStyle.Font
 
@@ -474,7 +494,9 @@ Public Class ClsStampaDataGridView
 
                     s = cell.FormattedValue.ToString
 
-                    gr.Graphics.DrawString(s, fnt, New SolidBrush(foreColor), cx, sf)
+                    Using br As New SolidBrush(foreColor)
+                        gr.Graphics.DrawString(s, fnt, br, cx, sf)
+                    End Using
 
                     .CurrentOrigin = New Point(.CurrentOrigin.X + cell.Size.Width, .CurrentOrigin.Y)
 
