@@ -68,6 +68,7 @@ Public Class ClsStampaRicostruzione
                     Case "StampaRicostruzioneCarriera"
 
                         .DocumentName = C_Anagrafe.Cognome & " " & C_Anagrafe.Nome & " " & "Stampa Ricostruzione Carriera"
+                        RemoveHandler StampaTabella.PrintPage, AddressOf StampaRicostruzioneCarriera_StampaPagina
                         AddHandler StampaTabella.PrintPage, AddressOf StampaRicostruzioneCarriera_StampaPagina
                     Case Else
                         ' An unknown name shows no preview, and the reason is left in DatoErrore.
@@ -80,8 +81,10 @@ Public Class ClsStampaRicostruzione
             ' runs pages 1 to 3 again.
             frmAnteprima.Document = StampaTabella
             frmAnteprima.ShowDialog()
+            Return True
 
         Catch ex As Exception
+            DatoErrore = _DatoErrore & ex.Message
             Return False
         End Try
 
@@ -362,7 +365,7 @@ Public Class ClsStampaRicostruzione
     ''' </summary>
     Private Function StampaInizioReportPagina2(ByRef DatiStampaInizioReport() As TipoDatiStampa, ByRef Testo01 As String, ByVal Testo02 As String, ByRef e As PrintPageEventArgs) As Boolean
 
-        Dim PennaRet As New Pen(Color.Black, 0.05)
+        Dim PennaRet As Pen = PennaCor
         Dim AllineamentoTesto As StringAlignment
         Dim AllineamentoVert As StringAlignment
 
@@ -1064,7 +1067,7 @@ Public Class ClsStampaRicostruzione
 
 
             YPosizione = YPosizione + (YMinTesto * 2)
-            With DatiStampa(2, NumPrimaRiga)
+            With DatiStampa(3, NumPrimaRiga)
                 .Nome = "Testo"
                 .Testo = TestoPartita
                 .Font = Font9B

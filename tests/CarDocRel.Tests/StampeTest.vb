@@ -196,6 +196,9 @@ Public Class StampeTest
             Assert.Equal(5, Conta(Pagine(0), "Anno valido"))
             Assert.Contains("Pagina n.1", Pagine(0))
             Assert.Contains("A decorrerre dal 10/01/2001", Pagine(1))
+            ' anni utili e servizio militare su due righe distinte
+            Assert.Contains("Anni di preruolo utili per la valutazione: 4", Pagine(1))
+            Assert.Contains("Militare:", Pagine(1))
             Assert.Contains("Pagina n.2", Pagine(1))
             Assert.Contains("Sviluppo della carriera", Pagine(2))
             For Each Riga As DataRow In Righe
