@@ -390,7 +390,7 @@ Public Class FrmAnagrafe
             ' ends up in the catch, and the later fields and the label keep their old values.
             C_Anagrafe.CodiceComuneNasc = CmbComune.SelectedItem("CodiceComune").ToString
             C_Anagrafe.SiglaComuneNasc = CmbComune.SelectedItem("Sigla").ToString
-            C_Anagrafe.NomeComuneNasc = CmbComune.SelectedItem("NomeComune").ToString
+            C_Anagrafe.NomeComuneNasc = CmbComune.SelectedItem("Comune").ToString
             C_Anagrafe.CAPComuneNasc = CmbComune.SelectedItem("CAP").ToString
             Etisigla.Text = C_Anagrafe.SiglaComuneNasc
         Catch ex As Exception
