@@ -29,6 +29,7 @@ Public Class FrmArchiviSalva
         ' Scegli restores only the current grid row. Each button disables the other until a save
         ' enables both again.
         If sender.name = "CmdScegli" Then
+            If AnagrafeBindingSource.Current Is Nothing Then Return
             CodiceDipende = AnagrafeBindingSource.Current("CodiceLavoratore")
 
             Filtro = "Codicelavoratore like '" & CodiceDipende & "'"
@@ -187,7 +188,10 @@ Public Class FrmArchiviSalva
         CmdSalva.Enabled = False
 
         Dim Risp As Integer = MsgBox("Salvo i dati ", MsgBoxStyle.YesNo, "Attenzione")
-        If Risp <> vbYes Then Exit Sub
+        If Risp <> vbYes Then
+            CmdSalva.Enabled = True
+            Exit Sub
+        End If
 
         Try
             CnArcDip.Open()
@@ -203,6 +207,8 @@ Public Class FrmArchiviSalva
                 DaDatiUtiliPreruolo.Update(DsArchivi, "DatiUtiliPreruoloReligione")
             Catch ex As Exception
                 MostraErrore(ex, "Errore in salvataggio Servizi")
+                CmdSalva.Enabled = True
+                Return
             End Try
 
             CmdScegli.Enabled = True
@@ -211,6 +217,7 @@ Public Class FrmArchiviSalva
 
         Catch ex As Exception
             MostraErrore(ex, "Errore in salvataggio Anagrafe")
+            CmdSalva.Enabled = True
             Return
 
         Finally
@@ -219,8 +226,8 @@ Public Class FrmArchiviSalva
 
         End Try
 
-        ' A failure in the related tables is only shown, so this also runs then and marks every
-        ' row unchanged.
+        ' A failure in the related tables returns before this, so their unsaved rows stay
+        ' pending.
         DsArchivi.AcceptChanges()
 
     End Sub

@@ -116,18 +116,27 @@ Public Class BackupTest
         End Using
         Assert.True(CancellaDipende("RB001"))
 
+        ' al primo Salva si risponde No, e Salva resta da premere
+        Dim Conferme As New Messaggi(DialogResult.No)
+        Dim SalvaAttivo As Boolean
         Dim Ripristino As Action(Of FrmArchiviSalva) =
             Sub(Maschera)
                 Maschera.CmdScegli.PerformClick()
                 Maschera.CmdSalva.PerformClick()
+                SalvaAttivo = Maschera.CmdSalva.Enabled
+                Conferme.Risposta = DialogResult.Yes
+                Maschera.CmdSalva.PerformClick()
             End Sub
-        Using Risposte As New Messaggi(DialogResult.Yes), Scelte As New Dialoghi(NomeBackup("CarDocRel"), Ripristino)
-            LeggeBackupArchivi("")
-            Assert.True(Scelte.ArchiviSalvaAperta)
-            Assert.Equal({"Salvo i dati "}, Risposte.Testi)
-            Assert.Equal(2, Scelte.DsRipristina.Tables("Anagrafe").Rows.Count)
-            Assert.Equal(4, Scelte.DsRipristina.Tables("ServiziPreRuoloReligione").Rows.Count)
-            Assert.Equal(4, Scelte.DsRipristina.Tables("DatiUtiliPreRuoloReligione").Rows.Count)
+        Using Conferme
+            Using Scelte As New Dialoghi(NomeBackup("CarDocRel"), Ripristino)
+                LeggeBackupArchivi("")
+                Assert.True(Scelte.ArchiviSalvaAperta)
+                Assert.True(SalvaAttivo)
+                Assert.Equal({"Salvo i dati ", "Salvo i dati "}, Conferme.Testi)
+                Assert.Equal(2, Scelte.DsRipristina.Tables("Anagrafe").Rows.Count)
+                Assert.Equal(4, Scelte.DsRipristina.Tables("ServiziPreRuoloReligione").Rows.Count)
+                Assert.Equal(4, Scelte.DsRipristina.Tables("DatiUtiliPreRuoloReligione").Rows.Count)
+            End Using
         End Using
 
         RicaricaArchivio()
