@@ -65,13 +65,14 @@ Public Class FrmDataRicostruzioneCarriera
             ' only this employee's row.
             VbAvvioCarriera.DaDateCarriera.Update(VbAvvioCarriera.DsArchivi, "DateCarriera")
             VbAvvioCarriera.DsArchivi.DateCarriera.AcceptChanges()
-            VbAvvioCarriera.CnArcDip.Close()
 
             '' 04/12/2007 caso in cui potrebbero esserci state modifiche dell'ultima ora
             VbAvvioCarriera.C_Anagrafe.Carriera.DataRichiestaRicostruzioneCarriera = Me.MtxtDataRichiestaRicostruzioneCarriera.Text
 
         Catch ex As Exception
             VBGenerali.MostraErrore(ex, "Salva Data")
+        Finally
+            VbAvvioCarriera.CnArcDip.Close()
         End Try
 
     End Sub
@@ -95,9 +96,10 @@ Public Class FrmDataRicostruzioneCarriera
             VbAvvioCarriera.CnArcDip.Open()
             VbAvvioCarriera.DaDateCarriera.Update(VbAvvioCarriera.DsArchivi, "DateCarriera")
             VbAvvioCarriera.DsArchivi.DateCarriera.AcceptChanges()
-            VbAvvioCarriera.CnArcDip.Close()
         Catch ex As Exception
             VBGenerali.MostraErrore(ex, "Salva Data")
+        Finally
+            VbAvvioCarriera.CnArcDip.Close()
         End Try
     End Sub
 End Class
