@@ -374,15 +374,17 @@ Public Class FrmDatiUtiliPreruoloReligione
 
             Catch DuplicaException As DuplicateNameException
 
+                VbAvvioCarriera.DsArchivi.Tables.Item("DatiUtiliPreruoloreligione").RejectChanges()
                 MostraErrore(DuplicaException, "")
 
             Catch ex As Exception
+                VbAvvioCarriera.DsArchivi.Tables.Item("DatiUtiliPreruoloreligione").RejectChanges()
                 MostraErrore(ex, "")
             Finally
                 VbAvvioCarriera.CnArcDip.Close()
             End Try
-            ' AcceptChanges here discards the deleted rows from the DataSet, so they leave the
-            ' grid even though the adapter call sits in its own Try.
+            ' AcceptChanges here discards the deleted rows from the DataSet once the adapter has
+            ' sent them; if the adapter failed, the rows were restored in the Catch above.
             VbAvvioCarriera.DsArchivi.Tables.Item("DatiUtiliPreruoloreligione").AcceptChanges
 
             If BdsDatiUtiliPreRuolo.Count = 0 Then
