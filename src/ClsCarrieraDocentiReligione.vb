@@ -444,7 +444,7 @@ Public Class ClsCarrieraDocentiReligione
                 CarrieraRuolo.DefaultView.Sort = "DataCorrente ASC"
                 ' DataColumn expressions read dates between # signs in month/day/year order,
                 ' whatever the current culture.
-                Dim F As String = "DataCorrente <=#" & _DataRichiestaRicostruzioneCarriera.ToString("M/dd/yyyy") & "#"
+                Dim F As String = "DataCorrente <=#" & _DataRichiestaRicostruzioneCarriera.ToString("M/dd/yyyy", CultureInfo.InvariantCulture) & "#"
 
                 ' ToTable copies the rows in the view's date order. That makes Last the latest
                 ' pre-tenure row dated on or before the request date. Last throws on an empty

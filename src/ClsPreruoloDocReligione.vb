@@ -237,8 +237,8 @@ Public Class ClsPreruoloDocReligione
                 ' DataTable expressions expect date literals between # in month/day/year form,
                 ' whatever the machine culture. The filter picks every service that covers the
                 ' start date of this period.
-                Dim Filtro As String = "DataInizio <= #" & DataInizioSede.ToString("M/dd/yyyy") & "#"
-                Filtro &= " and DataFine >= #" & DataInizioSede.ToString("M/dd/yyyy") & "#"
+                Dim Filtro As String = "DataInizio <= #" & DataInizioSede.ToString("M/dd/yyyy", CultureInfo.InvariantCulture) & "#"
+                Filtro &= " and DataFine >= #" & DataInizioSede.ToString("M/dd/yyyy", CultureInfo.InvariantCulture) & "#"
                 Dim Possesso As Boolean = False
                 Dim OreSvolteAnno As Integer = 0
                 For Each rigaServ As DataRow In TabellaServizi.Select(Filtro)
@@ -274,7 +274,7 @@ Public Class ClsPreruoloDocReligione
                 Dim DataIniz As Date = Riga.Item("DataInizio")
                 Dim DataFine As Date = Riga.Item("DataFine")
                 ' Only services lying wholly inside the school year are counted for it.
-                Dim Filtro As String = "codicelavoratore like '" & CodiceDipende & "' and DataInizio >= #" & DataIniz.ToString("M/dd/yyyy") & "# and DataFine <= #" & DataFine.ToString("M/dd/yyyy") & "#"
+                Dim Filtro As String = "codicelavoratore like '" & CodiceDipende & "' and DataInizio >= #" & DataIniz.ToString("M/dd/yyyy", CultureInfo.InvariantCulture) & "# and DataFine <= #" & DataFine.ToString("M/dd/yyyy", CultureInfo.InvariantCulture) & "#"
                 Dim ViewPreruolo As New DataView(VbAvvioCarriera.DsArchivi.ServiziPreruoloReligione)
                 ViewPreruolo.RowFilter = Filtro
                 If ViewPreruolo.Count > 0 Then

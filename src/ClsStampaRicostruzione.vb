@@ -185,7 +185,7 @@ Public Class ClsStampaRicostruzione
                 ''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''
 
                 DsArchivi.DatiUtiliPreruoloReligione.DefaultView.RowFilter = "CodiceLavoratore = '" & C_Anagrafe.CodiceDipende & "' and " &
-                    "  C_DataInizio < #" & Data.ToString("M/dd/yyyy") & "#"
+                    "  C_DataInizio < #" & Data.ToString("M/dd/yyyy", CultureInfo.InvariantCulture) & "#"
                 ' Dates inside # in a DataView filter are read in the invariant month/day/year
                 ' form, hence the fixed format. Only periods starting before the request date are
                 ' kept. ToTable returns a separate table, so the months and days written on page 1

@@ -571,7 +571,7 @@ Public Class FrmDatiUtiliPreruoloReligione
                 ' DataColumn expressions take #month/day/year# literals whatever the user's locale
                 ' is, for example #9/01/2010#. This keeps only rows whose whole period falls
                 ' inside the chosen school year.
-                Filtro = "codicelavoratore like '" & CodiceLavoratore & "' and C_DataInizio >= #" & DatainizioAnnoscolastico.ToString("M/dd/yyyy") & "# and C_DataFine <= #" & DataFineAnnoScolastico.ToString("M/dd/yyyy") & "#"
+                Filtro = "codicelavoratore like '" & CodiceLavoratore & "' and C_DataInizio >= #" & DatainizioAnnoscolastico.ToString("M/dd/yyyy", CultureInfo.InvariantCulture) & "# and C_DataFine <= #" & DataFineAnnoScolastico.ToString("M/dd/yyyy", CultureInfo.InvariantCulture) & "#"
                 ' Mono, quando il filtro accorcia la lista, rilegge la riga corrente prima di
                 ' riportarvi la posizione (.NET no) e lascia griglia e campi fermi: si parte dalla
                 ' prima riga
@@ -638,7 +638,7 @@ Public Class FrmDatiUtiliPreruoloReligione
                 Try
                     DataMemo = CType(rTabDati("C_DataFine"), Date)
                     'Criterio di ricerca aggiornato 31/102011
-                    Annoscolastico = " DataInizio <= #" & DataMemo.ToString("M/dd/yyyy") & "# and DataFine >= #" & DataMemo.ToString("M/dd/yyyy") & "#"
+                    Annoscolastico = " DataInizio <= #" & DataMemo.ToString("M/dd/yyyy", CultureInfo.InvariantCulture) & "# and DataFine >= #" & DataMemo.ToString("M/dd/yyyy", CultureInfo.InvariantCulture) & "#"
                     rowTabAnni = VbAvvioCarriera.DsArchivi.Tables("AnniScolastici").Select(Annoscolastico)
                     ' se trova l'anno scolastico  lo aggiunge al filtro
                     If rowTabAnni.Length > 0 Then 'popola se c'è qualcosa

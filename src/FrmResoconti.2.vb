@@ -135,13 +135,13 @@ Partial Public Class FrmResoconti
         strRicerca = "codicelavoratore like '" & Codice & "'"
         '            ' - AGGIORNAMENTO indici di ricerca
 
-        If (CkFiltraPerAnno.Checked) Then
+        If (CkFiltraPerAnno.Checked AndAlso CmbAnnoScolastico.SelectedItem IsNot Nothing) Then
 
             Dim DataInizioAnno As Date
             Dim DataFinAnno As Date
 
             ' SelectedItem must be a row of TabAnniFiltro with DataInizio and DataFine columns. If
-            ' no school year is selected, SelectedItem is Nothing and this line throws.
+            ' no school year is selected, SelectedItem is Nothing and the year filter is skipped.
             DataInizioAnno = CmbAnnoScolastico.SelectedItem("DataInizio")
             DataFinAnno = CmbAnnoScolastico.SelectedItem("DataFine")
 
@@ -149,7 +149,7 @@ Partial Public Class FrmResoconti
             ' starts before DataInizioAnno or ends after DataFinAnno is dropped, even if it
             ' overlaps the year. RowFilter reads #...# literals as month/day/year, hence the
             ' month-first format.
-            strRicerca = "codicelavoratore like '" & Codice & "' and DataInizio >= #" & DataInizioAnno.ToString("M/dd/yyyy") & "# and DataFine <= #" & DataFinAnno.ToString("M/dd/yyyy") & "#"
+            strRicerca = "codicelavoratore like '" & Codice & "' and DataInizio >= #" & DataInizioAnno.ToString("M/dd/yyyy", CultureInfo.InvariantCulture) & "# and DataFine <= #" & DataFinAnno.ToString("M/dd/yyyy", CultureInfo.InvariantCulture) & "#"
 
         End If
 

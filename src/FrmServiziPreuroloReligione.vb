@@ -498,7 +498,7 @@ Public Class FrmServiziPreuroloReligione
             ' DataView filter expressions read #...# literals month first, so the school-year
             ' bounds are written in that order whatever the screen format. Periods crossing either
             ' bound are left out.
-            Filtro = "codicelavoratore like '" & CodiceDipe & "' and DataInizio >= #" & DataInizioAnnoscolastico.ToString("M/dd/yyyy") & "# and DataFine <= #" & DataFineAnnoScolastico.ToString("M/dd/yyyy") & "#"
+            Filtro = "codicelavoratore like '" & CodiceDipe & "' and DataInizio >= #" & DataInizioAnnoscolastico.ToString("M/dd/yyyy", CultureInfo.InvariantCulture) & "# and DataFine <= #" & DataFineAnnoScolastico.ToString("M/dd/yyyy", CultureInfo.InvariantCulture) & "#"
             ' Mono, quando il filtro accorcia la lista, rilegge la riga corrente prima di riportarvi
             ' la posizione (.NET no) e lascia griglia e campi fermi: si parte dalla prima riga
             BdsServiziPreRuoloReligione.Position = 0

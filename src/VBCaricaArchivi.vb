@@ -448,7 +448,7 @@ Module VBCaricaArchivi
         '=== Classe che calcola l'anno scolastico in base alla data richiesta 
         '... Uso Dsarchivi perchè la data di questa funzione non è data dedotta può essere per 
         '... determinare un anno scolastico anche precedente ai dati utili 
-        Dim Query = " DataInizio <= #" & DataCor.ToString("M/dd/yyyy") & "# and DataFine >= #" & DataCor.ToString("M/dd/yyyy") & "#"
+        Dim Query = " DataInizio <= #" & DataCor.ToString("M/dd/yyyy", CultureInfo.InvariantCulture) & "# and DataFine >= #" & DataCor.ToString("M/dd/yyyy", CultureInfo.InvariantCulture) & "#"
         '=== Controllo la tabella AnniScolastici non la tabella TabellaAnniScolastici che è il 
         '=== risultato di questa funzione e se già presente nasconderebbe l'errore intenzionale
         Dim RigaTrovata() As DataRow = DsArchivi.Tables("AnniScolastici").Select(Query)
@@ -505,8 +505,8 @@ Module VBCaricaArchivi
                     ' spans two school years adds only the later one.
                     Dim DataCor As Date = RigaCor("DataFine")
                     '= La datafine mi da l'anno 
-                    Dim Query As String = " DataInizio <= #" & DataCor.ToString("M/dd/yyyy") &
-                    "# and DataFine >= #" & DataCor.ToString("M/dd/yyyy") & "#"
+                    Dim Query As String = " DataInizio <= #" & DataCor.ToString("M/dd/yyyy", CultureInfo.InvariantCulture) &
+                    "# and DataFine >= #" & DataCor.ToString("M/dd/yyyy", CultureInfo.InvariantCulture) & "#"
                     Dim Selezione() As DataRow = DsArchivi.Tables("AnniScolastici").Select(Query)
                     If Selezione.Length > 0 Then
                         '== I due anni scolastici anche quelli non validi come preruolo

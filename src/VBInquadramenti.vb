@@ -577,7 +577,7 @@ gestioneerrori:
         Scatti = 0
         ' This filters and sorts the shared DefaultView of Stipendi, and later readers of that
         ' view see it that way. Find looks up the "Anno" sort key.
-        QueryStip = "livello =" & ClasseLiv & " and datainizio = #" & DataProxClasseGiur.ToString("M/dd/yyyy") & "#"
+        QueryStip = "livello =" & ClasseLiv & " and datainizio = #" & DataProxClasseGiur.ToString("M/dd/yyyy", CultureInfo.InvariantCulture) & "#"
         DsStipendi.Tables("Stipendi").DefaultView.RowFilter = QueryStip
         DsStipendi.Tables("Stipendi").DefaultView.Sort = "Anno"
         IndiceGiur = DsStipendi.Tables("Stipendi").DefaultView.Find(ClasseAttualeGiur)
@@ -706,7 +706,7 @@ gestioneerrori:
         If ClasseLiv = 31 Then ClasseLiv = 30
         If DataCalcolo <= #12/31/1995# Then
             Ordinamento = "DataInizio ASC"
-            Criterio = "DataInizio <= #" & DataCalcolo.ToString("M/dd/yyyy") & "#"
+            Criterio = "DataInizio <= #" & DataCalcolo.ToString("M/dd/yyyy", CultureInfo.InvariantCulture) & "#"
             RecordStipendio = DsStipendi.Tables("QDateStipendi").Select(Criterio, Ordinamento)
             If RecordStipendio.Length <= 0 Then Exit Function
             DataPerRicerca = CDate(RecordStipendio.Last()("DataInizio"))
@@ -716,7 +716,7 @@ gestioneerrori:
         DataContratto = DataPerRicerca
         VistaStipendi = New DataView(DsStipendi.Tables("Stipendi"))
         VistaStipendi.RowFilter = Nothing
-        VistaStipendi.RowFilter = "livello = " & ClasseLiv & " and DataInizio = #" & DataPerRicerca.ToString("M/dd/yyyy") & "#"
+        VistaStipendi.RowFilter = "livello = " & ClasseLiv & " and DataInizio = #" & DataPerRicerca.ToString("M/dd/yyyy", CultureInfo.InvariantCulture) & "#"
         VistaStipendi.Sort = "Anno"
         Dim jx As Integer
         '#################CICLO PER TROVARE L'ANNO CON DATA ANTERIORE
@@ -761,7 +761,7 @@ ErrFasciaStipendio:
         If ClasseLiv = 31 Then ClasseLiv = 30
         VistaStipendi = New DataView(DsStipendi.Tables("Stipendi"))
         VistaStipendi.RowFilter = Nothing
-        VistaStipendi.RowFilter = "livello = " & ClasseLiv & " and anno = " & AnnoFascia & " and datainizio <=  #" & DataCalcolo.ToString("M/dd/yyyy") & "#"
+        VistaStipendi.RowFilter = "livello = " & ClasseLiv & " and anno = " & AnnoFascia & " and datainizio <=  #" & DataCalcolo.ToString("M/dd/yyyy", CultureInfo.InvariantCulture) & "#"
         VistaStipendi.Sort = "datainizio DESC"
         NomeFascia = VistaStipendi(0).Item("Classe")
 

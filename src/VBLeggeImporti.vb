@@ -172,7 +172,7 @@ Module VBLeggeImporti
         ' "anno <= Classe" lets rows for every seniority class up to Classe match. The latest
         ' DataInizio wins.
         StringaSel = "anno <= " & CStr(Classe) & " and livello =" & Livello & " and datainizio <=#" & _
-        DataCalcolo.ToString("M/dd/yyyy") & "#"
+        DataCalcolo.ToString("M/dd/yyyy", CultureInfo.InvariantCulture) & "#"
         StringaOrd = "DataInizio ASC"
         TabRCompAgg = DsStipendi.Tables("CompensoAggiuntivo").Select(StringaSel, StringaOrd)
         If TabRCompAgg.Length > 0 Then
@@ -208,8 +208,8 @@ Errore:
         ' Besides having started, the row must still be in force: datatermine must be strictly
         ' later than DataCalcolo.
         StringaSel = "anno <= " & CStr(Classe) & " and livello = " & Livello & " and datainizio <= #" & _
-                     DataCalcolo.ToString("M/dd/yyyy") & "# and datatermine >#" & _
-                     DataCalcolo.ToString("M/dd/yyyy") & "#"
+                     DataCalcolo.ToString("M/dd/yyyy", CultureInfo.InvariantCulture) & "# and datatermine >#" & _
+                     DataCalcolo.ToString("M/dd/yyyy", CultureInfo.InvariantCulture) & "#"
 
         TabAumenti = DsStipendi.Tables("VacaAumenti").Select(StringaSel)
         If TabAumenti.Length <= 0 Then
@@ -272,7 +272,7 @@ Errore:
         Anno = 0
         TabContingenza = New DataView(DsStipendi.Tables("Contingenza"))
         StringaSel = "anno = " & CStr(Anno) & " and livello =" & Livello & " and datainizio <=#" & _
-        DataCalcolo.ToString("M/dd/yyyy") & "#"
+        DataCalcolo.ToString("M/dd/yyyy", CultureInfo.InvariantCulture) & "#"
         TabContingenza.RowFilter = StringaSel
         If TabContingenza.Count > 0 Then
             TabContingenza.Sort = "DataInizio"
@@ -313,7 +313,7 @@ Errore:
         Livello = LivelloStipendio(CodiceMansione)
 
         StringaSel = "anno = " & CStr(Anno) & " and livello =" & Livello & " and datainizio <=#" & _
-        DataCalcolo.ToString("M/dd/yyyy") & "#"
+        DataCalcolo.ToString("M/dd/yyyy", CultureInfo.InvariantCulture) & "#"
         ' Ascending DataInizio makes Last the rate in force on DataCalcolo.
         StringaOrd = "DataInizio ASC"
         TabRStipendi = DsStipendi.Tables("Stipendi").Select(StringaSel, StringaOrd)
@@ -346,7 +346,7 @@ Errore:
         Livello = LivelloStipendio(CodiceMansione)
 
         StringaSel = "anno = " & CStr(Anno) & " and livello =" & Livello & " and datainizio <=#" & _
-        DataCalcolo.ToString("M/dd/yyyy") & "#"
+        DataCalcolo.ToString("M/dd/yyyy", CultureInfo.InvariantCulture) & "#"
         StringaOrd = "DataInizio ASC"
         TabRFunzione = DsStipendi.Tables("Funzione").Select(StringaSel, StringaOrd)
         If TabRFunzione.Length > 0 Then
@@ -436,7 +436,7 @@ Errore:
             ' ImportiScattiStip must have been filled by CalcolaImpScattiStip. Select gets no
             ' sort, so Last is the most recently added row dated on or before DataCorrente, which
             ' follows the career rows' order. Returns 0 when none is found or on error.
-            TabRDatiCar = DsCalcoli.ImportiScattiStip.Select("DataCorrente <= #" & DataCorrente.ToString("MM/dd/yyyy") & "#")
+            TabRDatiCar = DsCalcoli.ImportiScattiStip.Select("DataCorrente <= #" & DataCorrente.ToString("MM/dd/yyyy", CultureInfo.InvariantCulture) & "#")
             If TabRDatiCar.Length = 0 Then Return 0
             Return CDec(TabRDatiCar.Last.Item("ImportoScattoStip"))
         Catch ex As Exception
@@ -548,7 +548,7 @@ Errore:
 
         ' Same band filter as in ImpDetrazioni2007. Select gets no sort here, so Last relies on
         ' the table order that the ORDER BY Datainizio, ImportoFinale queries produce.
-        StringaSel = "Datainizio <= #" & DataCalcolo.ToString("M/dd/yyyy") & "# and  ImportoFinale > " & CStr(ImportoD) & _
+        StringaSel = "Datainizio <= #" & DataCalcolo.ToString("M/dd/yyyy", CultureInfo.InvariantCulture) & "# and  ImportoFinale > " & CStr(ImportoD) & _
                     " and  ImportoIniziale <= " & CStr(ImportoD) & ""
 
         TabRDetLav = Dataset.Tables("DetrazioniLav").Select(StringaSel)
@@ -791,7 +791,7 @@ Errore:
         ' literal is written month-first because DataTable expressions read dates that way.
         ' ImportoD comes from a Long, so CStr gives plain digits. Sorting by DataInizio makes Last
         ' the most recent band.
-        StringaSel = "Datainizio <= #" & DataCalcolo.ToString("M/dd/yyyy") & "# and  ImportoFinale > " & CStr(ImportoD) & _
+        StringaSel = "Datainizio <= #" & DataCalcolo.ToString("M/dd/yyyy", CultureInfo.InvariantCulture) & "# and  ImportoFinale > " & CStr(ImportoD) & _
                      " and  ImportoIniziale <= " & CStr(ImportoD) & ""
         StringaOrd = "DataInizio ASC"
 

@@ -414,7 +414,7 @@ L0:     ShowError()
             DataInizio = DsCalcoli.RiepilogoImportiStipendi.DefaultView.Item(0).Item("DataCorrente")
             DataFine = DsCalcoli.RiepilogoImportiStipendi.DefaultView.Item(DsCalcoli.RiepilogoImportiStipendi.DefaultView.Count - 1).Item("DataCorrente")
             ' DataTable expressions need dates as #MM/dd/yyyy#.
-            Filtro = "DataInizio >= #" & DataInizio.ToString("MM/dd/yyyy") & "# AND DataInizio <= #" & DataFine.ToString("MM/dd/yyyy") & "#"
+            Filtro = "DataInizio >= #" & DataInizio.ToString("MM/dd/yyyy", CultureInfo.InvariantCulture) & "# AND DataInizio <= #" & DataFine.ToString("MM/dd/yyyy", CultureInfo.InvariantCulture) & "#"
             For Each DrP As DataRow In DsStipendi.Tables("QDateStipendi").Select(Filtro)
                 MotivAttuale = 31
                 DatainizioCarriera = DrP.Item("Datainizio")
@@ -1097,7 +1097,7 @@ L0:     Select Case Err.Number
 
         RapportoOre = OreTurno / OreSetimana
         datacomposta = DataCal
-        ShowFine = "DataCorrente <= #" & datacomposta.ToString("MM/dd/yyyy") & "#"
+        ShowFine = "DataCorrente <= #" & datacomposta.ToString("MM/dd/yyyy", CultureInfo.InvariantCulture) & "#"
         DrDataCorre = DsCalcoli.RiepilogoImportiStipendi.Select(ShowFine, "DataCorrente DESC")
         If DrDataCorre.Length = 0 Then
             MsgBar("ERRORE: Impossibile calcolare lo stipendio mensile ", 0)
