@@ -79,7 +79,7 @@ Public Class FrmRicostruzioneCarrieraReligione
         Catch ex As Exception
             MsgBox(ex.Message, MsgBoxStyle.Critical, "General Error")
         End Try
-        MsgBar("Carico Dati", 0)
+        MsgBar("", 0)
 
 
     End Sub
@@ -237,7 +237,7 @@ Public Class FrmRicostruzioneCarrieraReligione
         Dim Stampa As New ClsStampaDataGridView(GrdCarrieraRicostruzionePreruolo)
         Dim Y1, Y2, Q As Integer
         Dim Fnt As Font
-        Q = 0
+        Q = GrdCarrieraRicostruzionePreruolo.Rows.Count
         Fnt = GrdCarrieraRicostruzionePreruolo.DefaultCellStyle.Font
         Y1 = 0
 
