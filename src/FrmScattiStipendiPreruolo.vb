@@ -15,10 +15,12 @@ Public Class FrmScattiStipendiPreruolo
 
     Private Sub FrmScattiPreruolo_Load(sender As Object, e As EventArgs) Handles Me.Load
 
-        ' On failure Load stops here: the grid is never bound and the date and checkbox are not
+        ' On failure Load binds the grid and stops here: the date and checkbox are not
         ' loaded.
         If Not C_Anagrafe.Carriera.CalcolaCarrieraPreruolo(TabellaCarriera) Then
             MsgBox("Impossibile Aggiornare la carriera", MsgBoxStyle.Critical, "AggiornaCarriera")
+            GrdCarrieraPreruolo.AutoGenerateColumns = False
+            GrdCarrieraPreruolo.DataSource = TabellaCarriera
             Exit Sub
         End If
 
@@ -73,7 +75,7 @@ Public Class FrmScattiStipendiPreruolo
         Catch ex As Exception
             Select Case sender.name
                 Case "MtxtDataRichiestaRicostruzioneCarriera"
-
+                    MostraErrore(ex, "Inserimento dati " & sender.name)
             End Select
         End Try
 
