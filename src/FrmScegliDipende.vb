@@ -68,6 +68,7 @@ Public Class FrmScegliDipende
             '
         Catch ex As Exception
             MostraErrore(ex, "Carica dati")
+            Exit Sub
         Finally
             ' This runs even when loading fails, so the status bar shows the code already assigned
             ' above.
@@ -93,6 +94,7 @@ Public Class FrmScegliDipende
         Dim book As DialogResult = CType(MsgBox("Sicuro di voler eliminare il dato ", MsgBoxStyle.OkCancel, "ATTENZIONE"), DialogResult)
         If book = Windows.Forms.DialogResult.Cancel Then Exit Sub
         '
+        If Me.BdvAnagrafe.BindingSource.Current Is Nothing Then Exit Sub
         codice = Me.BdvAnagrafe.BindingSource.Current("CodiceLavoratore")
         '
         Try
@@ -117,9 +119,6 @@ Public Class FrmScegliDipende
         ' when the row is gone.
         Riga = DsArchivi.Tables("Anagrafe").Rows.Find(codice) ' cerca la riga in tabella
         If IsNothing(Riga) Then MsgBar("Cancellazione effettuata", 0)
-        ' 
-        ' svuota il data set
-        DsArchivi.Clear()
         '
         If DvAnagrafe.Count = 0 Then CmdElimina.Enabled = False
         '
@@ -180,7 +179,22 @@ Public Class FrmScegliDipende
         ' Single quotes are doubled so a surname containing an apostrophe stays inside the string
         ' literal. The trailing % matches every surname that starts with the typed text. An empty
         ' box matches every row with a surname.
-        DvAnagrafe.RowFilter = "Cognome Like '" & TextPassato.Replace("'", "''") & "%'"
+        DvAnagrafe.RowFilter = "(codicelavoratore not like 'NESSUNO') and (codicelavoratore not like 'CoBak') and Cognome Like '" & EscapeLike(TextPassato) & "%'"
 
     End Sub
+
+    Private Function EscapeLike(ByVal s As String) As String
+        Dim sb As New System.Text.StringBuilder
+        For Each c As Char In s
+            Select Case c
+                Case "["c, "]"c, "*"c, "%"c
+                    sb.Append("[").Append(c).Append("]")
+                Case "'"c
+                    sb.Append("''")
+                Case Else
+                    sb.Append(c)
+            End Select
+        Next
+        Return sb.ToString()
+    End Function
 End Class

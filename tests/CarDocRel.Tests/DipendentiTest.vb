@@ -76,6 +76,28 @@ Public Class DipendentiTest
         Assert.Empty(DsArchivi.DateCarriera.Select("CodiceLavoratore = 'RC003'"))
     End Sub
 
+    ''' <summary>Scegli docente: la ricerca per cognome lascia fuori NESSUNO, Elimina toglie il solo docente scelto</summary>
+    <Fact>
+    Public Sub SceltaCercaEdEliminaUnDocente()
+        AvviaSuArchivi()
+        For Each Codice As String In {"NESSUNO", "RC005", "RC006"}
+            NuovoDocente(Codice)
+            Assert.True(SalvaDipende(Codice, "", 0))
+        Next
+        Using Risposte As New Messaggi, Scelta As New FrmScegliDipende
+            Scelta.Show()
+            Scelta.ToolStripTextBox1.Text = "Ro"
+            Dim Codici As Func(Of String()) = Function() Scelta.GrdDipende.Rows.Cast(Of DataGridViewRow).Select(Function(R) CStr(R.DataBoundItem("CodiceLavoratore"))).ToArray
+            Assert.Equal({"RC005", "RC006"}, Codici())
+            Scelta.CmdElimina.PerformClick()
+            Assert.Equal({"Sicuro di voler eliminare il dato "}, Risposte.Testi)
+            Assert.Equal({"RC006"}, Codici())
+        End Using
+        Assert.NotEmpty(DsArchivi.Tables("Comuni").Rows)
+        RicaricaArchivio()
+        Assert.Null(DsArchivi.Anagrafe.Rows.Find("RC005"))
+    End Sub
+
     <Fact>
     Public Sub SalvaDipendeRifiutaUnCognomeVuoto()
         AvviaSuArchivi()
