@@ -58,12 +58,12 @@ Public Class FrmServiziPreuroloReligione
         If BdsServiziPreRuoloReligione.Count > 0 And BdsServiziPreRuoloReligione.Position >= 0 Then
             Dim C_Contratto = BdsServiziPreRuoloReligione.Current
             Dim DataInizio As Date = C_Contratto("DataInizio")
-            ' Only the year code and label are needed, so the date outputs get Nothing.
-            TrovaAnnoPerData(DataInizio, Nothing, Nothing, CodiceAnno, Annoscolastico)
+            ' The end-date checks go by the school year of the row now shown.
+            TrovaAnnoPerData(DataInizio, DataInizioAnnoCorrente, DataFineAnnoCorrente, CodiceAnno, Annoscolastico)
             EtiCodiceAnno.Text = CodiceAnno
             EtiAnnoScolastico.Text = Annoscolastico
         Else
-            If BdsServiziPreRuoloReligione.Position > -1 Then
+            If BdsServiziPreRuoloReligione.Count = 0 Then
                 EtiCodiceAnno.Text = ""
                 EtiAnnoScolastico.Text = ""
             End If
@@ -147,7 +147,7 @@ Public Class FrmServiziPreuroloReligione
         If (C_Anagrafe.Carriera.CodiceMansioneImmissione = "25") And (C_Anagrafe.Carriera.DataInizioPossessoTitoloSuperiore <> #1/1/3000#) Then
             DataInPossessoTitolo = C_Anagrafe.Carriera.DataInizioPossessoTitoloSuperiore
 
-        ElseIf (C_Anagrafe.Carriera.CodiceMansioneImmissione = "26") And (C_Anagrafe.Carriera.DataInizioPossessoTitoloSuperiore <> #1/1/3000#) Then
+        ElseIf (C_Anagrafe.Carriera.CodiceMansioneImmissione = "26") And (C_Anagrafe.Carriera.DataInizioPossessoTitoloElementare <> #1/1/3000#) Then
             DataInPossessoTitolo = C_Anagrafe.Carriera.DataInizioPossessoTitoloElementare
         End If
         ' A worker with no periods starts on a blank new row. Otherwise totals are rebuilt and the
@@ -272,7 +272,7 @@ Public Class FrmServiziPreuroloReligione
                     Dim datafin As Date = #1/1/1900#
                     If StringaData.Length = 10 And Date.TryParse(StringaData, datafin) Then
                         ' The end date must fall inside the school year that holds the start date.
-                        ' Both bounds come from the last start date typed.
+                        ' Both bounds come from the start date of the row shown or the last one typed.
                         If (DataFineAnnoCorrente > #1/1/1900#) And (datafin > DataFineAnnoCorrente) Then
                             MsgBox("La data finale sembra errata", MsgBoxStyle.Critical + MsgBoxStyle.ApplicationModal, "Attenzione")
                             Exit Sub
@@ -338,7 +338,8 @@ Public Class FrmServiziPreuroloReligione
                 End If
             End If
         Catch ex As Exception
-
+            VBGenerali.MostraErrore(ex, "Salva dato")
+            Exit Sub
         End Try
 
         Try

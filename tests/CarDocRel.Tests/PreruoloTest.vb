@@ -111,6 +111,31 @@ Public Class PreruoloTest
     End Sub
 
     <Fact>
+    Public Sub MascheraServiziControllaLaDataFinaleSullAnnoDellaRigaScelta()
+        AvviaSuArchivi()
+        NuovoDocente()
+        Servizio(#9/15/2015#, #6/30/2016#)
+        Servizio(#9/12/2017#, #6/30/2018#)
+        Using Risposte As New Messaggi, Maschera As New FrmServiziPreuroloReligione
+            Maschera.Show()
+            Application.DoEvents()
+            ' inizio ritoccato sul periodo 2017/18, poi la fine del periodo 2015/16
+            Scrive(Maschera.MtxtDataIniziale, "09/13/2017")
+            Dim Servizi As DataGridView = Griglia(Maschera, "GrdServiziPreruoloReligione")
+            Servizi.Focus()
+            Servizi.CurrentCell = Servizi.Rows(0).Cells.Cast(Of DataGridViewCell).First(Function(C) C.Visible)
+            Application.DoEvents()
+            Scrive(Maschera.MtxtDataFinale, "06/29/2016")
+            Maschera.CmdSalva.Focus()
+            Maschera.CmdSalva.PerformClick()
+            Assert.Empty(Risposte.Testi)
+            Maschera.Close()
+        End Using
+        RicaricaArchivio()
+        Assert.Equal(#6/29/2016#, DsArchivi.ServiziPreruoloReligione.Select("DataInizio = #9/15/2015#").Single()("DataFine"))
+    End Sub
+
+    <Fact>
     Public Sub MascheraServiziRifiutaUnaDataFinalePrimaDellInizio()
         AvviaSuArchivi()
         NuovoDocente()
