@@ -635,6 +635,7 @@ Public Class FrmServiziRuolo
 
         Stprinter.Document = StampaDatiRuolo
         Call Stprinter.ShowDialog()
+        Stprinter.Dispose()
 
     End Sub
     Private Sub StampaDatiRuolo_StampaPagina(ByVal sender As Object, ByVal e As System.Drawing.Printing.PrintPageEventArgs)
