@@ -61,7 +61,7 @@ Module VBGenerali
             Errore = Posizione
         End If
 
-        MsgBox(Posizione & vbCrLf & "ERRORE: " & ex.Message, MsgBoxStyle.Critical, RegApplicazione)
+        MsgBox(Errore & vbCrLf & "ERRORE: " & ex.Message, MsgBoxStyle.Critical, RegApplicazione)
 
     End Sub
     Friend Function CalcDiffDate(ByVal Data1 As Date, ByVal Data2 As Date,
@@ -183,6 +183,7 @@ Module VBGenerali
             Anno = CInt(delta_mesi \ 12)
             Mese = CInt(delta_mesi Mod 12)
             Anno = Anno * segno
+            Mese = Mese * segno
             delta_mesi = delta_mesi * segno
             Giorno = 0
 
@@ -283,6 +284,7 @@ ERR_Diffdate:
                     ' finds the other copy's window and not this one.
                     Mio.text = Mio.handle.ToString
                     AppActivate(tempo)
+                    End
                 End If
 
             End If
@@ -496,9 +498,10 @@ ERR_Diffdate:
         Try
             ' apre il file INI
             Dim oFs As StreamReader = File.OpenText("Pensione.ini")
+            oFs.Close()
         Catch ex As Exception
             MostraErrore(ex, "Apre file INI")
-            Return True
+            Return False
         End Try
 
         Return 1
