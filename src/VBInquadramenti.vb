@@ -8,7 +8,7 @@ Module VbInquadramenti
     Friend Sub AbakCreaTabellaInquadro96()
         With TBInquadro96
             .Columns.Add("DataCorrente", Type.GetType("System.DateTime"))
-            .Columns.Add("Mansione", Type.GetType("System.String"), 60)
+            .Columns.Add("Mansione", Type.GetType("System.String"))
             .Columns.Add("AnniGiuridEcon", Type.GetType("System.Int16"))
             .Columns.Add("MesiGiuridEcon", Type.GetType("System.Single"))
             .Columns.Add("AnniSoloEcon", Type.GetType("System.Int16"))
@@ -18,13 +18,13 @@ Module VbInquadramenti
             .Columns.Add("Anni95", Type.GetType("System.Int16"))
             .Columns.Add("Posiz95", Type.GetType("System.Int16"))
             .Columns.Add("Classe96", Type.GetType("System.Int16"))
-            .Columns.Add("Classe96Assegnata", Type.GetType("System.String"), 10)
+            .Columns.Add("Classe96Assegnata", Type.GetType("System.String"))
             .Columns.Add("AnniNellaClasse", Type.GetType("System.Int16"))
             .Columns.Add("AnniMancanti", Type.GetType("System.Int16"))
             .Columns.Add("OreAggiornamento", Type.GetType("System.Int16"))
             .Columns.Add("DataProssimoCambio", Type.GetType("System.DateTime"))
             .Columns.Add("ClasseSuccessiva", Type.GetType("System.Int16"))
-            .Columns.Add("ClasseSuccessivaAssegnata", Type.GetType("System.String"), 10)
+            .Columns.Add("ClasseSuccessivaAssegnata", Type.GetType("System.String"))
             .Columns.Add("Stip95", Type.GetType("System.Decimal"))
             .Columns.Add("Funz95", Type.GetType("System.Decimal"))
             .Columns.Add("Aumenti95", Type.GetType("System.Decimal"))
@@ -38,7 +38,7 @@ Module VbInquadramenti
             .Columns.Add("MesiComplessivi96", Type.GetType("System.Int16"))
             .Columns.Add("Rateo96", Type.GetType("System.Decimal"))
             .Columns.Add("Rateo96Mensile", Type.GetType("System.Decimal"))
-            .Columns.Add("Incremento97", Type.GetType("System.Int16"))
+            .Columns.Add("Incremento97", Type.GetType("System.Decimal"))
             .Columns.Add("MesiMaturati97", Type.GetType("System.Int16"))
             .Columns.Add("MesiComplessivi97", Type.GetType("System.Int16"))
             .Columns.Add("Rateo97", Type.GetType("System.Decimal"))
@@ -463,14 +463,14 @@ Module VbInquadramenti
         Exit Sub
 
 
-' Error 5 shows the message and retries the same statement. Errors 430 and 91 show it and leave,
+' Error 5 shows the message and leaves. Errors 430 and 91 show it and leave,
 ' and 3021 leaves without a message. Any other error shows it and falls out of the procedure. In
 ' no case is the row accepted.
 gestioneerrori:
         Select Case Err.Number
             Case 5
                 ShowError()
-                Resume
+                Exit Sub
             Case 430, 91
                 ShowError()
                 Exit Sub
@@ -875,14 +875,14 @@ ErrFasciaStipendio:
                 AnniRichiesti = 288
         End Select
 
-        If GiorniGiuridici > AnniRichiesti Then
+        If GiorniGiuridici > AnniRichiesti * 30 Then
             Return DataImGiuridica
         End If
 
         AnniAnzianita = 0
         MesiAnzianita = 0
         GiorniAnzianita = 0
-        DividiGiorni(GiorniAnzianita, AnniAnzianita, MesiAnzianita, GiorniAnzianita, 0)
+        DividiGiorni(GiorniGiuridici, AnniAnzianita, MesiAnzianita, GiorniAnzianita, 0)
         ' More than 15 leftover days count as a month.
         If GiorniAnzianita > 15 Then MesiAnzianita = MesiAnzianita + 1
         MesiAnzianita = MesiAnzianita + (AnniAnzianita * 12)
@@ -1026,15 +1026,16 @@ ErrFasciaStipendio:
         Dim pos As Integer = 0
         RestoMesiFinoa96 = 0
         MesiEconomici = 0
+        Giornieconomici = 0
         GiorniRuolo = 0
         ClasseAttuale = ClasseStipendioGiorni(DataUltimo96, GiorniRuolo, Giornieconomici, MansioneNuova, Giorniruolomesi, ClasseAlMomento, ClasseSucc)
         ' This climbs one band per pass until the next band's salary exceeds the assigned total or
         ' band 35 is reached. If it stops at 35 first, the lower salary stays 0.
         Do Until StipInquadroClasseSupDir > StipTotAssegn Or ClasseAttuale >= 35
-            StipInquadroClasseSupDir = ImpStipendi(ClasseSucc, MansioneNuova, DataUltimo96) + VacanzAumento(DataUltimo96, ClasseAttuale, MansioneNuova, "AuNo")
+            StipInquadroClasseSupDir = ImpStipendi(ClasseSucc, MansioneNuova, DataUltimo96) + VacanzAumento(DataUltimo96, ClasseSucc, MansioneNuova, "AuNo")
             If StipInquadroClasseSupDir > StipTotAssegn Then
                 'stipendio Inferiore x il dir.amm
-                StipInquadroClasseInfDir = ImpStipendi(ClasseAttuale, MansioneNuova, DataUltimo96) + VacanzAumento(DataUltimo96, pos, MansioneNuova, "AuNo")
+                StipInquadroClasseInfDir = ImpStipendi(ClasseAttuale, MansioneNuova, DataUltimo96) + VacanzAumento(DataUltimo96, ClasseAttuale, MansioneNuova, "AuNo")
                 Exit Do
             End If
             ' Ten months past ClasseSucc years keeps the count inside band ClasseSucc on this 1
