@@ -864,10 +864,10 @@ Module VBStampaReport
         Titolo(3) = "Mansione"
         Titolo(4) = "Posiz Retrib."
         Titolo(5) = "Scatto"
-        Titolo(6) = "Ore Fatte"
-        Titolo(7) = "Ore Mansione"
-        Titolo(8) = "Posiz Retrib."
-        Titolo(9) = "Posiz Retrib."
+        Titolo(6) = "Posiz Retrib."
+        Titolo(7) = "Ore Fatte"
+        Titolo(8) = "Ore Aggiunt."
+        Titolo(9) = "Ore Mansione"
         Titolo(10) = "Imp. ad Pers."
 
         'Larghezza colonne
@@ -1102,7 +1102,7 @@ Module VBStampaReport
         Mf = 2
 
         'Crea l'intestazione vera e propria
-        For Colonna As Integer = 1 To 10
+        For Colonna As Integer = 1 To 9
 
             DatiStampa(Colonna, IndiceColonna).Testo = Titolo(5)           ' Testo del titolo della colonna
 
@@ -1282,10 +1282,10 @@ Module VBStampaReport
         Titolo(3) = "Mansione"
         Titolo(4) = "Posiz Retrib."
         Titolo(5) = "Scatto"
-        Titolo(6) = "Ore Fatte"
-        Titolo(7) = "Ore Mansione"
-        Titolo(8) = "Posiz Retrib."
-        Titolo(9) = "Posiz Retrib."
+        Titolo(6) = "Posiz Retrib."
+        Titolo(7) = "Ore Fatte"
+        Titolo(8) = "Ore Aggiunt."
+        Titolo(9) = "Ore Mansione"
         Titolo(10) = "Imp. ad Pers."
 
         'Larghezza colonne
@@ -1530,6 +1530,7 @@ Module VBStampaReport
         Try
             ' Per ogni riga della griglia (parte da UNO in quanto la colonna zero è solo di servizio)
             For Each riga As DataGridViewRow In DatiGriglia.Rows
+                If riga.IsNewRow Then Continue For
 
                 ' Per ogni diario dei calcoli di ruolo presenta i dati
                 For Colonna As Integer = 1 To Colonne - 1
@@ -1540,9 +1541,8 @@ Module VBStampaReport
                         With DatiStampa(IndiceColonna, Colonna)
                             ' Column 1 prints the grid's formatted text as shown on screen, while
                             ' the others print the raw Value. A Nothing value throws on ToString
-                            ' and leaves that cell unfilled. Rows includes the new-row line when
-                            ' the grid allows adding rows, so that line is placed too, as far as
-                            ' its cells convert.
+                            ' and leaves that cell unfilled. The new-row line of the grid is
+                            ' skipped above and is not placed.
                             If Colonna = 1 Then
                                 .Testo = Cella.FormattedValue.ToString
                             Else
@@ -1949,6 +1949,7 @@ Module VBStampaReport
 
             ' * Impostazione della informazioni minime
             DocStampa.DefaultPageSettings = VbStampaFunzioni.DocumentoCampione.DefaultPageSettings
+            DocStampa.Dispose()
 
 
             ' ** Dimensionamento delle varie matrici
@@ -1991,6 +1992,7 @@ Module VBStampaReport
             'Linee aggiuntive
             Dim StampaTestoBase As New Font("Arial", 9, FontStyle.Regular)
             Dim Altezza As Integer = StampaTestoBase.Height
+            StampaTestoBase.Dispose()
 
 
             ' This is the number of Altezza lines between Pied(1).PosiY and Pied(2).PosiY, rounded

@@ -257,6 +257,8 @@ Public Class StampeTest
             Assert.Contains("Rossi Maria", A.Testo)
             Assert.Contains("100 09/01/2001", A.Testo)
             Assert.Contains("110 09/01/2004", A.Testo)
+            ' i titoli sopra le colonne (la prima parola): posizione, poi ore fatte, aggiuntive e della mansione
+            Assert.Contains("Mot. Data Mansione Posiz Scatto Posiz Ore Ore Ore Imp. ad Pers.", A.Testo)
             F.Close()
         End Using
     End Sub
