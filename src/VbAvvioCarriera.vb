@@ -113,9 +113,13 @@ Module VbAvvioCarriera
         Try
             ' A connection string is empty before the first configuration and after
             ' ApreTutteLeConnessioni fails on it. The loop ends only when all three databases
-            ' open, or through the Catch below. Each failed attempt reruns the archive search.
+            ' open, when the user declines to retry, or through the Catch below. Each failed
+            ' attempt reruns the archive search.
             If CnIrpef.ConnectionString = "" Or CnArcStip.ConnectionString = "" Or CnArcDip.ConnectionString = "" Then
                 Do Until AggiornaStringaConnessioneDatabase()
+                    If MsgBox("Impossibile aprire gli archivi, riprovo?", MsgBoxStyle.YesNo, "Attenzione") = MsgBoxResult.No Then
+                        End
+                    End If
                     If SettaggioInizialePosizioneArchivi() = False Then
                         MsgBox("Impossibile Trovare gli archivi il programma  viene terminato", vbCritical, "Attenzione ")
                     End If
@@ -291,7 +295,9 @@ Module VbAvvioCarriera
         Catch ex As Exception
             ' A write failure removes the partial file and returns False. The administrator hint
             ' appears only to users who are not in the Administrators role.
-            My.Computer.FileSystem.DeleteFile(Application.StartupPath + "\PensSET.dat")
+            If My.Computer.FileSystem.FileExists(Application.StartupPath + "\PensSET.dat") Then
+                My.Computer.FileSystem.DeleteFile(Application.StartupPath + "\PensSET.dat")
+            End If
             If My.User.IsInRole(ApplicationServices.BuiltInRole.Administrator) = False Then
                 MessageBox.Show("Per il salvataggio in uscita è necessario eseguire  il programma come amministratore", "ATTENZIONE", MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
             End If
@@ -465,7 +471,7 @@ Module VbAvvioCarriera
             myPoColonnaLargheza.DataType = System.Type.GetType("System.Int16")
             myTablePosizioniDati.Columns.Add(myPoColonnaLargheza)
             Dim myPoColonnaFontCor As New DataColumn("FontCor")
-            myPoColonnaFontCor.DataType = System.Type.GetType("System.string")
+            myPoColonnaFontCor.DataType = System.Type.GetType("System.String")
             myTablePosizioniDati.Columns.Add(myPoColonnaFontCor)
             Dim myPoColonnaFontAltezza As New DataColumn("FontAltezza")
             myPoColonnaFontAltezza.DataType = System.Type.GetType("System.Int16")
@@ -614,6 +620,7 @@ Module VbAvvioCarriera
                 ScrivePensSET()
                 Return True
             Else
+                ChiudeTutteLeConnessioni()
                 Return False
 
             End If
