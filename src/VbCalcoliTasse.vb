@@ -187,7 +187,7 @@ Module VbCalcoliTasse
         'È STATA RIPRISTINATA  E MODIFICATA PER LA PARTE CHE 
         'IMPORTAVA DATI RELATIVI ALLA DATA INIZIO ='01/01/1998'
         '***********************************************
-        Dim StringaSql As String = "select * from NotaxFamiglia"
+        Dim StringaSql As String = "select * from NotaxFamiglia order by DataInizio"
         Dim DbCmdNoTaxFamiglie As New OleDbCommand(StringaSql, CnIrpef)
         Dim dbDaNoTaxFamiglie As New OleDbDataAdapter(DbCmdNoTaxFamiglie)
         Dim DsNoTaxFamiglie As New DataSet
@@ -195,7 +195,8 @@ Module VbCalcoliTasse
             CnIrpef.Open()
             dbDaNoTaxFamiglie.Fill(DsNoTaxFamiglie, "NoTaxFamiglia")
         Catch ex As Exception
-
+            MostraErrore(ex, "Calcolo No Tax Famiglia")
+            Return 0
         Finally
             CnIrpef.Close()
         End Try
@@ -205,9 +206,9 @@ Module VbCalcoliTasse
         ' e le mette in ordine decrescente in modo di usare sempre l'ultima cioè quella che più si avvicina
         'alla data di calcolo
 
-        StringaSql = "DataInizio <= #" & DataCalcolo.ToString("MM/dd/yyyy") & "#"
-        ' The query has no ORDER BY, so Last picks the latest DataInizio only if the table returns
-        ' its rows in date order.
+        StringaSql = "DataInizio <= #" & DataCalcolo.ToString("MM/dd/yyyy", CultureInfo.InvariantCulture) & "#"
+        ' The query orders rows by DataInizio, so Last picks the latest DataInizio on or before
+        ' DataCalcolo.
         RigaTabella = DsNoTaxFamiglie.Tables("NoTaxFamiglia").Select(StringaSql)
         If RigaTabella.Length = 0 Then
             Call MsgBar("ERRORE: Non trovato data in NO tax Family", 0)
@@ -418,6 +419,8 @@ Module VbCalcoliTasse
             DbDaDateIrpefRegione.Fill(DsIrpefRegione, "DateIrpefRegione")
 
         Catch Exc As Exception
+            MostraErrore(Exc, "Calcolo Irpef Regionale")
+            Return 0
         Finally
             CnIrpef.Close()
         End Try
@@ -447,7 +450,7 @@ Module VbCalcoliTasse
         ' L'ULTIMA TABELLA DELLE ALIQUOTE
 
 
-        StringaSql = "DataInizio <= #" & DataCalcolo.ToString("MM/dd/yyyy") & "#"
+        StringaSql = "DataInizio <= #" & DataCalcolo.ToString("MM/dd/yyyy", CultureInfo.InvariantCulture) & "#"
         Dim RigheTabella As DataRow()
         ' At least one rate date on or before DataCalcolo must exist for the region, otherwise
         ' Last below throws.
@@ -459,7 +462,7 @@ Module VbCalcoliTasse
         ' DataTable.Select only reads a dot as the decimal separator, but Decimal.ToString follows
         ' the machine's culture. That is why an Italian "20000,50" becomes "20000.50" before it is
         ' joined into this filter.
-        StringaSql = "datainizio = #" & DataCaricata.ToString("MM/dd/yyyy") & "# and ImportoIniziale <= " & StringaImporto & ""
+        StringaSql = "datainizio = #" & DataCaricata.ToString("MM/dd/yyyy", CultureInfo.InvariantCulture) & "# and ImportoIniziale <= " & StringaImporto & ""
 
         ' Last relies on Select keeping the fill order (Datainizio, ImportoFinale). The final row
         ' is then the bracket with the highest start at or below the amount.
@@ -536,6 +539,8 @@ Module VbCalcoliTasse
             DbDaDateIrpef.Fill(DsIrpef, "DateIrpef")
 
         Catch Exc As Exception
+            MostraErrore(Exc, "Calcolo Irpef")
+            Return 0
         Finally
             CnIrpef.Close()
         End Try
@@ -558,7 +563,7 @@ Module VbCalcoliTasse
         GiornoCalcolo = DataCalcolo.Day
 
 
-        StringaSql = "DataInizio <= #" & DataCalcolo.ToString("MM/dd/yyyy") & "#"
+        StringaSql = "DataInizio <= #" & DataCalcolo.ToString("MM/dd/yyyy", CultureInfo.InvariantCulture) & "#"
         Dim RigheTabella As DataRow()
         RigheTabella = DsIrpef.Tables("DateIrpef").Select(StringaSql)
         ' Nessuna tabella in vigore alla data: come senza tabelle, imposta zero
@@ -567,7 +572,7 @@ Module VbCalcoliTasse
 
         'selezione delle ultime apliquote Irpef in vigore alal data di calcolo
         Dim DataCaricata As Date = RigheTabella.Last.Item("DataInizio")
-        StringaSql = "datainizio = #" & DataCaricata.ToString("MM/dd/yyyy") & "# and ImportoIniziale <= " & StringaImporto & ""
+        StringaSql = "datainizio = #" & DataCaricata.ToString("MM/dd/yyyy", CultureInfo.InvariantCulture) & "# and ImportoIniziale <= " & StringaImporto & ""
 
         ' Relies on rows keeping the fill order, as in the regional calculation. The last row is
         ' the bracket with the highest start not above the amount.
@@ -624,6 +629,7 @@ Module VbCalcoliTasse
             DbdaRiduzioni.Fill(DsRiduzioni, "Qriduzioni")
         Catch ex As Exception
             MostraErrore(ex, "Calcola Riduzioni")
+            Return False
         Finally
             CnIrpef.Close()
         End Try
@@ -648,12 +654,12 @@ Module VbCalcoliTasse
         If DsRiduzioni.Tables("DateRiduzioni").Rows.Count = 0 Then Return False
 
 
-        SQLContingControl = "datainizio <= #" & DataCalcolo & "#"
+        SQLContingControl = "datainizio <= #" & DataCalcolo.ToString("MM/dd/yyyy", CultureInfo.InvariantCulture) & "#"
         Dim RigheTabella As DataRow()
         RigheTabella = DsRiduzioni.Tables("DateRiduzioni").Select(SQLContingControl)
         If RigheTabella.Length = 0 Then Return False
         Dim DataCaricata As Date = RigheTabella.Last.Item("DataInizio")
-        SQLContingControl = "DataInizio = #" & DataCaricata & "#"
+        SQLContingControl = "DataInizio = #" & DataCaricata.ToString("MM/dd/yyyy", CultureInfo.InvariantCulture) & "#"
         Dim righeTabella1 As DataRow()
 
 
@@ -793,6 +799,8 @@ Module VbCalcoliTasse
             DbDaDateIrpef.Fill(DsAliquoteIrpef, "DateIrpef")
 
         Catch Exc As Exception
+            MostraErrore(Exc, "Percentuale Max su Irpef")
+            Return 0
         Finally
             CnIrpef.Close()
         End Try
@@ -815,14 +823,14 @@ Module VbCalcoliTasse
         GiornoCalcolo = DataCalcolo.Day
 
 
-        StringaSql = "DataInizio <= #" & DataCalcolo.ToString("MM/dd/yyyy") & "#"
+        StringaSql = "DataInizio <= #" & DataCalcolo.ToString("MM/dd/yyyy", CultureInfo.InvariantCulture) & "#"
         Dim RigheTabella As DataRow()
         RigheTabella = DsAliquoteIrpef.Tables("DateIrpef").Select(StringaSql)
 
 
         'selezione delle ultime aliquote Irpef in vigore alal data di calcolo
         Dim DataCaricata As Date = RigheTabella.Last.Item("DataInizio")
-        StringaSql = "datainizio = #" & DataCaricata.ToString("MM/dd/yyyy") & "# and ImportoIniziale <= " & StringaImporto & ""
+        StringaSql = "datainizio = #" & DataCaricata.ToString("MM/dd/yyyy", CultureInfo.InvariantCulture) & "# and ImportoIniziale <= " & StringaImporto & ""
 
         Dim righeTabella2 As DataRow() = DsAliquoteIrpef.Tables("AliquoteIrpef").Select(StringaSql)
         ImportoFinale = righeTabella2.Last.Item("ImportoFinale")
