@@ -221,11 +221,21 @@ L0:     ShowError()
         DsStipendi.Tables("PosizioniRetributive").DefaultView.Sort = "posizione" ' bisogna essere ordinato
         Ann = DsStipendi.Tables("PosizioniRetributive").DefaultView.Find(FasciaIniziale)
 
+        If Ann < 0 Then
+            x = "TrovaFasciaStip: Fascia non trovata"
+            y = 0
+            MsgBar(x, y)
+            Return False
+        End If
+
         ' Moving down from index 0 stays at index 0.
         If Ann >= 0 And TipoRicerca = 1 Then
             Ann = Ann + 1
         ElseIf Ann > 0 And TipoRicerca = 2 Then
             Ann = Ann - 1
+        End If
+        If Ann >= DsStipendi.Tables("PosizioniRetributive").DefaultView.Count Then
+            Ann = DsStipendi.Tables("PosizioniRetributive").DefaultView.Count - 1
         End If
 
         FasciaTrovata = DsStipendi.Tables("PosizioniRetributive").DefaultView(Ann)("posizione")
@@ -1284,15 +1294,16 @@ L0:     Select Case Err.Number
         RedoGene = 0
         Select Case DataRif
             Case Is <= DateSerial(2003, 12, 31)
-                RedoGene = CalcoloIrpef(TotImptButto - (MediaPerc * 12), IRpef, DataRif)
+                ImpoIrpef = TotImptButto - (MediaPerc * 12)
+                RedoGene = CalcoloIrpef(ImpoIrpef, IRpef, DataRif)
             Case DateSerial(2003, 12, 31) To DateSerial(2004, 12, 31)
                 ImpoIrpef = ImponibileAnnuo - NoTaxArea - TotRit
                 RedoGene = CalcoloIrpef(ImpoIrpef, PercScontIRPEF, DataRif)
-                IRpef = CSng(IrpefMese * 100 / ImpoIrpef)
+                IRpef = CSng(RedoGene * 100 / ImpoIrpef)
             Case DateSerial(2005, 1, 1) To DateSerial(2006, 12, 31)
                 ImpoIrpef = ImponibileAnnuo - NoTaxArea - NoFamiliArea - TotRit
                 RedoGene = CalcoloIrpef(ImpoIrpef, PercScontIRPEF, DataRif)
-                IRpef = CSng(IrpefMese * 100 / ImpoIrpef)
+                IRpef = CSng(RedoGene * 100 / ImpoIrpef)
             Case Is >= DateSerial(2007, 1, 1)
                 ImpoIrpef = ImponibileAnnuo - TotRit
                 RedoGene = CalcoloIrpef(ImpoIrpef, IRpef, DataRif)
@@ -1322,6 +1333,8 @@ L0:     Select Case Err.Number
 
         If DataRif < DateSerial(2005, 1, 1) Or DataRif > DateSerial(2006, 12, 31) Then
             IrpefMese = RedoGene - ((DETconiuge + DETfigli + DETLavDip + DETAltriFamiliari) * 12)
+        Else
+            IrpefMese = RedoGene
         End If
 
         IrpefMese = IrpefMese + (ContToc * 12)

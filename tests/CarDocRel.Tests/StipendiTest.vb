@@ -124,6 +124,21 @@ Public Class StipendiTest
     End Sub
 
     <Fact>
+    Public Sub StipendioDel2005ConLImpostaLorda()
+        ' nel 2005 e 2006 le riduzioni sono nell'imponibile (no tax area): l'imposta e' quella lorda
+        DocenteConCarriera("RS006")
+        C_Anagrafe.MeseCalcoloStipendio = 3
+        C_Anagrafe.AnnoCalcoloStipendio = 2005
+        Using Risposte As New Messaggi
+            CarDocRel.My.MyProject.Forms.MdiInizio.CalcolaStipendiCarriera()
+            Assert.Empty(Risposte.Testi)
+        End Using
+        Dim Mese As DataRow = DsCalcoli.StipendioMese.Rows(0)
+        Assert.True(CDec(Mese("IrpefLordo")) > 0)
+        Assert.Equal(CDec(Mese("IrpefLordo")), CDec(Mese("Irpef")), 2)
+    End Sub
+
+    <Fact>
     Public Sub CalcoloIrpefSulConfineFraDueScaglioni()
         AvviaSuArchivi()
         ' la connessione IRPEF resta aperta dall'avvio; CalcolaStipendio la trova chiusa da CalcoloRiduzioni
