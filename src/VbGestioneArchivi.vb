@@ -62,10 +62,11 @@ Module VbGestioneArchivi
                 Return True
 
             Catch concurrencyEx As DBConcurrencyException
-                ' This branch shows the first column of the failing row and then falls through
-                ' to the final Return True.
+                ' This branch shows the first column of the failing row and then returns
+                ' False.
                 Dim messaggio As String = "Concurrency violation" & vbCrLf & concurrencyEx.Row(0)
                 MessageBox.Show(messaggio)
+                Return False
 
             Catch ex As Exception
                 MostraErrore(ex, "Errore in cancella")
@@ -539,7 +540,7 @@ Module VbGestioneArchivi
                 .FileName = FileDaCercare
                 .Multiselect = False
                 .ShowReadOnly = True
-                .DefaultExt = Filtro
+                .DefaultExt = "xls"
                 If .ShowDialog() <> DialogResult.OK OrElse .FileName = "" Then
                     Exit Sub
                 End If
@@ -570,6 +571,7 @@ Module VbGestioneArchivi
         Catch ex As Exception
             MsgBox(ex.Message, MsgBoxStyle.Critical, "General Error")
             Conn.Close()
+            Exit Sub
         End Try
 
         ' DataView.Find searches the Sort column, so the sort must be set before the lookup.
