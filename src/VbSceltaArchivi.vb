@@ -14,7 +14,7 @@ Module VbSceltaArchivi
         Dim Strpath As String = Application.ExecutablePath
         Dim StrApp As String = Application.ProductName
         Dim RispostaFunzione As String = ""
-        Dim LocStringaDatabase As String = ""
+        Dim LocStringaDatabase As String = StringaDatabaseIniziale
         Dim Rispo As String = ""
         If StringaDatabaseIniziale > "" Then Rispo = Dir(StringaDatabaseIniziale)
         Dim TipoArchivio As String = "(*.mdb)|*.mdb"
@@ -90,7 +90,7 @@ Module VbSceltaArchivi
                 .FileName = MiaArchivio
                 .Multiselect = False
                 .ShowReadOnly = True
-                .DefaultExt = TipoArchivio
+                .DefaultExt = System.IO.Path.GetExtension(MiaArchivio).TrimStart("."c)
                 If .ShowDialog() <> DialogResult.OK Then Return False
                 If .FileName = "" Then Return False
                 ' Only a file whose path ends with the expected name, ignoring case, is accepted;
