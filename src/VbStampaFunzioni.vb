@@ -274,15 +274,14 @@ Module VbStampaFunzioni
         Return True
       End If
 
-      If TeSt.DisegnaRettangolo Then
-        e.Graphics.DrawRectangle(TeSt.PennaRettangolo, AreaTeCor)
-      End If
-
-
-      ' The fill comes after the outline and the text comes last, so the text stays on top of the
-      ' fill.
+      ' The fill comes before the outline and the text comes last, so the outline and the text
+      ' stay on top of the fill.
       If TeSt.ColoraRettangolo Then
                e.Graphics.FillRectangle(TeSt.ColoreRettangolo, AreaTeCor)
+      End If
+
+      If TeSt.DisegnaRettangolo Then
+        e.Graphics.DrawRectangle(TeSt.PennaRettangolo, AreaTeCor)
       End If
 
       ' In Visual Basic a Nothing string compares equal to "", so entries with no Testo draw no
@@ -342,18 +341,20 @@ Module VbStampaFunzioni
 
     Try
       If AnteprimaStampa = False Then
-        Dim pDialog As New PrintDialog()
+        Using pDialog As New PrintDialog()
         pDialog.Document = DocumentoStampa
 
         If (pDialog.ShowDialog() = DialogResult.OK) Then
           DocumentoStampa.Print()
         End If
+        End Using
       Else
-        Dim pPrevDialog As New PrintPreviewDialog()
+        Using pPrevDialog As New PrintPreviewDialog()
         pPrevDialog.Document = DocumentoStampa
         ' Shows two pages side by side.
         pPrevDialog.PrintPreviewControl.Columns = 2
         pPrevDialog.ShowDialog()
+        End Using
 
       End If
 
@@ -423,6 +424,13 @@ Module VbStampaFunzioni
     FormatoStringaF.Alignment = StringAlignment.Near
     PuntoIN.Y = PuntoIN.Y + TrasformainCentPollici(1)
     EtichettaData = Date.Today.ToShortDateString
+    Dati03.Font = FontImm
+    Dati03.Coloretesto = Brushes.Black
+    Dati03.RapportoAltezzaRiga = 1
+    Dati03.LarghezzaF = LarghezzaTabulatori
+    Dati03.PosiY = PuntoIN.Y
+    Dati03.PosiX = PuntoIN.X
+    Dati03.Testo = EtichettaData
 
 
     StampaTestoCor(Dati03, e)
@@ -430,14 +438,20 @@ Module VbStampaFunzioni
 
     PuntoIN.X = TrasformainCentPollici(140)
     EtichettaData = "pag. " & PaginaCorrente.ToString
+    Dati03.PosiX = PuntoIN.X
+    Dati03.Testo = EtichettaData
     StampaTestoCor(Dati03, e)
 
     PuntoIN.X = TrasformainCentPollici(155)
 
     EtichettaData = "di  " & PagineTotali.ToString
+    Dati03.PosiX = PuntoIN.X
+    Dati03.Testo = EtichettaData
 
     StampaTestoCor(Dati03, e)
 
+    FontImm.Dispose()
+    PenComp.Dispose()
 
     Return True
   End Function
@@ -1028,14 +1042,15 @@ Module VbStampaFunzioni
             .RapportoAltezzaRiga = 2
         End With
 
+    CoordY = CoordY + DatiStampaInizioReport(ContDati).Altezza
 
     ContDati = ContDati + 1
         With DatiStampaInizioReport(ContDati)
             .Nome = "EtiSpiegazione"
             .Testo = Testo02
             .PosiX = CoordSinistro
-            ' CoordY is not advanced after the title here, unlike in RptInizioReport, so this text
-            ' starts at the title's height.
+            ' CoordY is advanced by the title box height above, so this text starts just under
+            ' the title.
             .PosiY = CoordY
 
             .LarghezzaF = FoglioStampa.BaseAreaStampa
@@ -1609,6 +1624,16 @@ Module VbStampaFunzioni
       PosiY004 = PosiY004 + Altezza01
     Next
 
+    FontStampa.Dispose()
+    FontStampaItal.Dispose()
+    FontStampaBold.Dispose()
+    FontStampa12.Dispose()
+    FontStampa12Bold.Dispose()
+    FontStampa12BoldIt.Dispose()
+    FontStampa14.Dispose()
+    FontStampa14It.Dispose()
+    FontStampa14BoldIt.Dispose()
+    PenSottile.Dispose()
 
   End Sub
 
