@@ -63,9 +63,10 @@ Public Class FrmDataTitoloStudi
             ' AcceptChanges must come after Update: called earlier, it would drop the rows marked
             ' as deleted and nothing would reach the database.
             VbAvvioCarriera.DsArchivi.DateCarriera.AcceptChanges()
-            VbAvvioCarriera.CnArcDip.Close()
         Catch ex As Exception
             MostraErrore(ex, "Salva Data")
+        Finally
+            VbAvvioCarriera.CnArcDip.Close()
         End Try
 
     End Sub
@@ -135,12 +136,13 @@ Public Class FrmDataTitoloStudi
             VbAvvioCarriera.CnArcDip.Open()
             VbAvvioCarriera.DaDateCarriera.Update(VbAvvioCarriera.DsArchivi, "DateCarriera")
             VbAvvioCarriera.DsArchivi.DateCarriera.AcceptChanges()
-            VbAvvioCarriera.CnArcDip.Close()
             Msg = ""
             TipoMsg = 0
             Call VbAvvioCarriera.MsgBar(Msg, TipoMsg)
         Catch ex As Exception
             MostraErrore(ex, "Salva Data")
+        Finally
+            VbAvvioCarriera.CnArcDip.Close()
         End Try
     End Sub
 End Class
