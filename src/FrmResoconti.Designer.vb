@@ -41,7 +41,7 @@ Partial Class FrmResoconti
         Me.TabPreruolo = New System.Windows.Forms.TabControl()
         Me.TabPreruoloReligione = New System.Windows.Forms.TabPage()
         Me.CkFiltraPerAnno = New System.Windows.Forms.CheckBox()
-        Me.EtiAnnoScpòastico = New System.Windows.Forms.Label()
+        Me.EtiAnnoScolastico = New System.Windows.Forms.Label()
         Me.EtiDataFineAnno = New System.Windows.Forms.Label()
         Me.EtiDataInizioAnno = New System.Windows.Forms.Label()
         Me.CmbAnnoScolastico = New System.Windows.Forms.ComboBox()
@@ -238,7 +238,7 @@ Partial Class FrmResoconti
         Me.TabPreruoloReligione.BackColor = System.Drawing.Color.FromArgb(CType(CType(255, Byte), Integer), CType(CType(255, Byte), Integer), CType(CType(192, Byte), Integer))
         Me.TabPreruoloReligione.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
         Me.TabPreruoloReligione.Controls.Add(Me.CkFiltraPerAnno)
-        Me.TabPreruoloReligione.Controls.Add(Me.EtiAnnoScpòastico)
+        Me.TabPreruoloReligione.Controls.Add(Me.EtiAnnoScolastico)
         Me.TabPreruoloReligione.Controls.Add(Me.EtiDataFineAnno)
         Me.TabPreruoloReligione.Controls.Add(Me.EtiDataInizioAnno)
         Me.TabPreruoloReligione.Controls.Add(Me.CmbAnnoScolastico)
@@ -267,16 +267,16 @@ Partial Class FrmResoconti
         Me.CkFiltraPerAnno.Text = "Filtro"
         Me.CkFiltraPerAnno.UseVisualStyleBackColor = False
         '
-        'EtiAnnoScpòastico
+        'EtiAnnoScolastico
         '
-        Me.EtiAnnoScpòastico.BackColor = System.Drawing.Color.FromArgb(CType(CType(192, Byte), Integer), CType(CType(255, Byte), Integer), CType(CType(255, Byte), Integer))
-        Me.EtiAnnoScpòastico.Font = New System.Drawing.Font("Microsoft Sans Serif", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.EtiAnnoScpòastico.Location = New System.Drawing.Point(788, 8)
-        Me.EtiAnnoScpòastico.Margin = New System.Windows.Forms.Padding(1, 0, 1, 0)
-        Me.EtiAnnoScpòastico.Name = "EtiAnnoScpòastico"
-        Me.EtiAnnoScpòastico.Size = New System.Drawing.Size(97, 22)
-        Me.EtiAnnoScpòastico.TabIndex = 152
-        Me.EtiAnnoScpòastico.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
+        Me.EtiAnnoScolastico.BackColor = System.Drawing.Color.FromArgb(CType(CType(192, Byte), Integer), CType(CType(255, Byte), Integer), CType(CType(255, Byte), Integer))
+        Me.EtiAnnoScolastico.Font = New System.Drawing.Font("Microsoft Sans Serif", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.EtiAnnoScolastico.Location = New System.Drawing.Point(788, 8)
+        Me.EtiAnnoScolastico.Margin = New System.Windows.Forms.Padding(1, 0, 1, 0)
+        Me.EtiAnnoScolastico.Name = "EtiAnnoScolastico"
+        Me.EtiAnnoScolastico.Size = New System.Drawing.Size(97, 22)
+        Me.EtiAnnoScolastico.TabIndex = 152
+        Me.EtiAnnoScolastico.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
         '
         'EtiDataFineAnno
         '

@@ -9,7 +9,7 @@ Partial Class FrmResoconti
     Private WithEvents GrdServiziPreruoloReligione As System.Windows.Forms.DataGridView
     Private WithEvents GrdAnniPreruoloReligione As System.Windows.Forms.DataGridView
     Friend WithEvents Label2 As System.Windows.Forms.Label
-    Friend WithEvents EtiAnnoScpòastico As System.Windows.Forms.Label
+    Friend WithEvents EtiAnnoScolastico As System.Windows.Forms.Label
     Friend WithEvents EtiDataFineAnno As System.Windows.Forms.Label
     Friend WithEvents EtiDataInizioAnno As System.Windows.Forms.Label
     Friend WithEvents CmbAnnoScolastico As System.Windows.Forms.ComboBox
