@@ -2,6 +2,7 @@ Imports System.Data.OleDb
 Public Class FrmScegliDipende
 
     Private DvAnagrafe As New DataView
+    Private Const FiltroElenco As String = "(codicelavoratore not like 'NESSUNO') and (codicelavoratore not like 'CoBak')"
     Private DaAnagrafeCorrente As New OleDbDataAdapter
     Private AnagrafeBindingSource As New BindingSource
 
@@ -13,7 +14,7 @@ Public Class FrmScegliDipende
             DvAnagrafe.Table = DsArchivi.Tables("Anagrafe")
             DvAnagrafe.Sort = "Cognome, Nome"
             ' Records coded NESSUNO or CoBak are kept out of the list.
-            DvAnagrafe.RowFilter = "(codicelavoratore not like 'NESSUNO') and (codicelavoratore not like 'CoBak')"
+            DvAnagrafe.RowFilter = FiltroElenco
         Catch ex As System.NullReferenceException
             MsgBar("Servizi non di ruolo non trovati", 0)
         Catch ex As Exception
@@ -179,7 +180,7 @@ Public Class FrmScegliDipende
         ' Single quotes are doubled so a surname containing an apostrophe stays inside the string
         ' literal. The trailing % matches every surname that starts with the typed text. An empty
         ' box matches every row with a surname.
-        DvAnagrafe.RowFilter = "(codicelavoratore not like 'NESSUNO') and (codicelavoratore not like 'CoBak') and Cognome Like '" & EscapeLike(TextPassato) & "%'"
+        DvAnagrafe.RowFilter = FiltroElenco & " and Cognome Like '" & EscapeLike(TextPassato) & "%'"
 
     End Sub
 
