@@ -37,6 +37,17 @@ Public Class StipendiTest
         Return Riga
     End Function
 
+    ''' <summary>Calcola stipendi per il mese scelto, senza messaggi: la riga dello stipendio del mese</summary>
+    Private Function StipendioDelMese(ByVal Mese As Integer, ByVal Anno As Integer) As DataRow
+        C_Anagrafe.MeseCalcoloStipendio = Mese
+        C_Anagrafe.AnnoCalcoloStipendio = Anno
+        Using Risposte As New Messaggi
+            CarDocRel.My.MyProject.Forms.MdiInizio.CalcolaStipendiCarriera()
+            Assert.Empty(Risposte.Testi)
+        End Using
+        Return DsCalcoli.StipendioMese.Rows(0)
+    End Function
+
     <Fact>
     Public Sub CalcolaDelRiepilogoDaUnaRigaPerCambioConImportiDalleTabelleETotale()
         DocenteConCarriera("RS001")
@@ -102,12 +113,7 @@ Public Class StipendiTest
     <Fact>
     Public Sub ImportiInLirePrimaDel2002EInEuroDopo()
         DocenteConCarriera("RS003")
-        C_Anagrafe.MeseCalcoloStipendio = 1
-        C_Anagrafe.AnnoCalcoloStipendio = 1999
-        Using Risposte As New Messaggi
-            CarDocRel.My.MyProject.Forms.MdiInizio.CalcolaStipendiCarriera()
-            Assert.Empty(Risposte.Testi)
-        End Using
+        Dim Mese As DataRow = StipendioDelMese(1, 1999)
         ' il riepilogo prende le tabelle in lire fino al 2001 e in euro dal 2002
         Assert.Equal(19500000D, CDec(Riepilogo(#10/1/2001#)("Stipendio")))
         Assert.Equal(11480D, CDec(Riepilogo(#1/1/2002#)("Stipendio")))
@@ -117,7 +123,6 @@ Public Class StipendiTest
         Assert.Equal(11480D / 12, CDec(Mensile(2002, 1)("Stipendio")), 2)
         ' lo stipendio di gennaio 1999 resta in lire, con la detrazione per lavoro della tabella in
         ' lire sul reddito annuo e l'IRPEF degli scaglioni 1998
-        Dim Mese As DataRow = DsCalcoli.StipendioMese.Rows(0)
         Assert.Equal(19500000D / 12, CDec(Mese("StipendioBase")), 0)
         Assert.Equal(1250000D / 12, CDec(Mese("DetLavDip")), 0)
         Assert.Equal(CDec(Mese("IrpefLordo")) - CDec(Mese("DetLavDip")), CDec(Mese("Irpef")), 0)
@@ -127,13 +132,7 @@ Public Class StipendiTest
     Public Sub StipendioDel2005ConLImpostaLorda()
         ' nel 2005 e 2006 le riduzioni sono nell'imponibile (no tax area): l'imposta e' quella lorda
         DocenteConCarriera("RS006")
-        C_Anagrafe.MeseCalcoloStipendio = 3
-        C_Anagrafe.AnnoCalcoloStipendio = 2005
-        Using Risposte As New Messaggi
-            CarDocRel.My.MyProject.Forms.MdiInizio.CalcolaStipendiCarriera()
-            Assert.Empty(Risposte.Testi)
-        End Using
-        Dim Mese As DataRow = DsCalcoli.StipendioMese.Rows(0)
+        Dim Mese As DataRow = StipendioDelMese(3, 2005)
         Assert.True(CDec(Mese("IrpefLordo")) > 0)
         Assert.Equal(CDec(Mese("IrpefLordo")), CDec(Mese("Irpef")), 2)
     End Sub
@@ -208,13 +207,7 @@ Public Class StipendiTest
     Public Sub MesePrimaDel1996ConLaFunzione()
         ' carriera ricostruita nel 1994: fino al 1995 lo stipendio del mese comprende la funzione
         DocenteConCarriera("RS005", 1988, #10/1/1994#)
-        C_Anagrafe.MeseCalcoloStipendio = 3
-        C_Anagrafe.AnnoCalcoloStipendio = 1995
-        Using Risposte As New Messaggi
-            CarDocRel.My.MyProject.Forms.MdiInizio.CalcolaStipendiCarriera()
-            Assert.Empty(Risposte.Testi)
-        End Using
-        Dim Mese As DataRow = DsCalcoli.StipendioMese.Rows(0)
+        Dim Mese As DataRow = StipendioDelMese(3, 1995)
         Assert.Equal("Funzione", Mese("EtiImp07"))
         Assert.True(CDec(Mese("Imp07")) > 0)
     End Sub
