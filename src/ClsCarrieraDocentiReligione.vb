@@ -179,13 +179,13 @@ Public Class ClsCarrieraDocentiReligione
     End Property
     Friend Property DataInizioCalcoloScattiBiennali() As String
         Get
-            Return _DataCalcoloRicostruzioneCarriera.ToShortDateString
+            Return _DataInizioCalcoloScattiBiennali.ToShortDateString
         End Get
         Set(ByVal value As String)
             Try
-                If Date.TryParse(value, _DataCalcoloRicostruzioneCarriera) = False Then _DataCalcoloRicostruzioneCarriera = DataErrata
+                If Date.TryParse(value, _DataInizioCalcoloScattiBiennali) = False Then _DataInizioCalcoloScattiBiennali = DataErrata
             Catch ex As Exception
-                _DataCalcoloRicostruzioneCarriera = DataErrata
+                _DataInizioCalcoloScattiBiennali = DataErrata
             End Try
         End Set
     End Property
@@ -217,9 +217,9 @@ Public Class ClsCarrieraDocentiReligione
     End Property
 
     ''' <summary>
-    ''' Unset dates hold the year-3000 placeholder, so a plain less-than comparison selects the
-    ''' earlier of two real dates. When no branch applies, the placeholder is stored and False is
-    ''' returned.
+    ''' Unset dates hold the year-3000 placeholder, so a plain comparison selects the earlier of
+    ''' two real dates, or the supplied one when both are the same day. When no branch applies,
+    ''' the placeholder is stored and False is returned.
     ''' </summary>
     Private Function AggiornaDataPossessoTitolo() As Boolean
 
@@ -227,7 +227,7 @@ Public Class ClsCarrieraDocentiReligione
             DataInizioPossessoTitolo = _DataInizioPossessoTitoloFornita
         ElseIf _DataInizioPossessoTitoloRilevata <> DataErrata And _DataInizioPossessoTitoloFornita = DataErrata Then
             DataInizioPossessoTitolo = _DataInizioPossessoTitoloRilevata
-        ElseIf _DataInizioPossessoTitoloFornita <> DataErrata And _DataInizioPossessoTitoloFornita < _DataInizioPossessoTitoloRilevata Then
+        ElseIf _DataInizioPossessoTitoloFornita <> DataErrata And _DataInizioPossessoTitoloFornita <= _DataInizioPossessoTitoloRilevata Then
             DataInizioPossessoTitolo = _DataInizioPossessoTitoloFornita
         ElseIf _DataInizioPossessoTitoloRilevata <> DataErrata And _DataInizioPossessoTitoloRilevata < _DataInizioPossessoTitoloFornita Then
             DataInizioPossessoTitolo = _DataInizioPossessoTitoloRilevata
@@ -835,6 +835,7 @@ Public Class ClsCarrieraDocentiReligione
             Loop
         Catch ex As Exception
             Call MostraErrore(ex, "Errore nella riscostruzione carriera")
+            Return False
         End Try
         Return True
 

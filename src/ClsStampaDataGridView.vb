@@ -156,7 +156,7 @@ Public Class ClsStampaDataGridView
         sf.Trimming = StringTrimming.EllipsisCharacter
         sf.FormatFlags = StringFormatFlags.NoWrap
 
-        For Each column As DataGridViewColumn In DataGridView.Columns
+        For Each column As DataGridViewColumn In DataGridView.Columns.Cast(Of DataGridViewColumn).Where(Function(c As DataGridViewColumn) c.Visible).OrderBy(Function(c As DataGridViewColumn) c.DisplayIndex)
 
             Dim r As Rectangle = New Rectangle(CurrentOrigin.X, CurrentOrigin.Y, column.HeaderCell.Size.Width, column.HeaderCell.Size.Height)
 
@@ -263,7 +263,7 @@ Public Class ClsStampaDataGridView
 
         For Each row As DataGridViewRow In DataGridView.Rows
 
-            For Each column As DataGridViewColumn In DataGridView.Columns
+            For Each column As DataGridViewColumn In DataGridView.Columns.Cast(Of DataGridViewColumn).Where(Function(c As DataGridViewColumn) c.Visible).OrderBy(Function(c As DataGridViewColumn) c.DisplayIndex)
 
                 Dim cell As DataGridViewCell = row.Cells(column.Index)
                 Dim cx As Rectangle = New Rectangle(CurrentOrigin.X, CurrentOrigin.Y, cell.Size.Width, cell.Size.Height)
@@ -432,7 +432,7 @@ Public Class ClsStampaDataGridView
 
                 Dim row As DataGridViewRow = .DataGridView.Rows(r)
 
-                For Each column As DataGridViewColumn In .DataGridView.Columns
+                For Each column As DataGridViewColumn In .DataGridView.Columns.Cast(Of DataGridViewColumn).Where(Function(c As DataGridViewColumn) c.Visible).OrderBy(Function(c As DataGridViewColumn) c.DisplayIndex)
 
                     Dim cell As DataGridViewCell = row.Cells(column.Index)
                     Dim cx As Rectangle = New Rectangle(.CurrentOrigin.X, .CurrentOrigin.Y, cell.Size.Width, cell.Size.Height)

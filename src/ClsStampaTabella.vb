@@ -91,6 +91,7 @@ Partial Public Class ClsStampaTabella
             frmAnteprima.ShowDialog()
             ' Il riepilogo stipendi gira il foglio del documento campione, comune a tutte le stampe
             DocumentoCampione.DefaultPageSettings.Landscape = False
+            Return True
 
         Catch ex As System.Exception
             Return False

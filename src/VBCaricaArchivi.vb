@@ -585,7 +585,7 @@ Module VBCaricaArchivi
                                                 "' and CodiceMotivazione = '" & MotivazionePrevl & _
                                                "'")
             If Rigacorr.Length > 0 Then
-                DataTitolo = Rigacorr(0)("DataCorente")
+                DataTitolo = Rigacorr(0)("DataCorrente")
                 C_Anagrafe.Carriera.DataInizioPossessoTitoloFornita = DataTitolo
                 Fornita = "F"
             End If
@@ -945,8 +945,10 @@ Module VBCaricaArchivi
                     DaDatiUtiliPreruolo.Update(DsArchivi, "DatiUtiliPreRuoloreligione")
                 Catch ex As DuplicateNameException
                     MostraErrore(ex, "")
+                    Return False
                 Catch ex As Exception
                     MostraErrore(ex, "")
+                    Return False
                 Finally
                     CnArcDip.Close()
                 End Try
@@ -977,12 +979,15 @@ Module VBCaricaArchivi
                         '== Al momento inserisco anche quelli non validi 
                         DsArchivi.Tables("DatiUtiliPreruoloReligione").Rows.Add(RigaDati)
                         ' Each row is sent to the database on its own, so an error is reported for
-                        ' that row and the loop goes on with the next.
+                        ' that row, which is taken back out of memory, and the loop goes on with
+                        ' the next.
                         DaDatiUtiliPreruolo.Update(DsArchivi, "DatiUtiliPreruoloReligione")
                     Catch ex As DuplicateNameException
                         MostraErrore(ex, "")
+                        DsArchivi.Tables("DatiUtiliPreruoloReligione").RejectChanges()
                     Catch ex As Exception
                         MostraErrore(ex, "")
+                        DsArchivi.Tables("DatiUtiliPreruoloReligione").RejectChanges()
                     End Try
                     DsArchivi.Tables("DatiUtiliPreruoloreligione").AcceptChanges()
                 Next

@@ -53,7 +53,8 @@ Module VBLeggeImporti
                 Importo = 36000
             Case Diplo
                 Importo = 36000
-            Case Media, Importo = 48000
+            Case Media
+                Importo = 48000
             Case Secon, RelMed
                 Importo = 48000
             Case Conse
@@ -571,7 +572,7 @@ Errore:
             TabRDetAltriF = Dataset.Tables("DetrazioniAltriFam").Select(StringaSel)
             DetrAltriFam = CSng(TabRDetAltriF.Last.Item("importodetrazione") / 12)
             NAltriF = C_Anagrafe.NumeroAltriFam
-            DetFam = NAltriF * DetrAltriFam / 12
+            DetFam = NAltriF * DetrAltriFam
         End If
 
         MDetMoglie = CInt(C_Anagrafe.DatoConiuge)

@@ -2008,6 +2008,7 @@ Module VBStampaReport
             Dim PosINIY As Integer = VbStampaFunzioni.FoglioStampa.PosiYIn + 180
             ' This must equal the Y passed for Pied(2), so body rows stop above the last line.
             Dim PosFiny As Integer = VbStampaFunzioni.FoglioStampa.PosiYFin - 10
+            Azione = AbakStampaCorpoAnniPreRuoloReligione(TabRieprseV, rcdTabella, Fine, PosINIY, PosFiny, e)
 
             'intestazione
             For I As Integer = 1 To 35

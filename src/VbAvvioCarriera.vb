@@ -779,10 +779,11 @@ Module VbAvvioCarriera
                     End If
                     ' For example, a coefficient of 1.5 on a yearly mean of 104.2 gives 156.3.
                     Dim MediaRiv As Single = Coeff * MediaAnnoStat
-                    Dim newrow As DataRow
+                    Dim newrow As DataRow = DsCalcoli.IstatRivalutato.NewRow
                     newrow("Anno") = AnnoDestinazione
                     newrow("MediaIstat") = MediaAnnoStat
                     newrow("MediaRivalutata") = MediaRiv
+                    DsCalcoli.IstatRivalutato.Rows.Add(newrow)
                     Indice("CoeffRaccordo") = Coeff
                 Next
 

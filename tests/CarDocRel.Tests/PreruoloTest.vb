@@ -256,6 +256,44 @@ Public Class PreruoloTest
         Assert.Equal({"2015 286 True 120", "2016 286 True 120"}, DatiUtili())
     End Sub
 
+    ''' <summary>L'archivio ArcDip rifiuta ogni DELETE o INSERT sui dati utili, come un archivio bloccato</summary>
+    Private Sub ArchivioRifiuta(ByVal Operazione As String)
+        Using Cn As New Mono.Data.Sqlite.SqliteConnection("Data Source=" & DatabaseArcDip), Cmd As Mono.Data.Sqlite.SqliteCommand = Cn.CreateCommand()
+            Cn.Open()
+            Cmd.CommandText = "CREATE TRIGGER Rifiuta" & Operazione & " BEFORE " & Operazione & " ON DatiUtiliPreruoloReligione BEGIN SELECT RAISE(ABORT, 'archivio bloccato'); END"
+            Cmd.ExecuteNonQuery()
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub CaricaInDatiUtiliConLArchivioCheRifiutaNonMescolaVecchiENuovi()
+        AvviaSuArchivi()
+        NuovoDocente()
+        AltroDocente()
+        Servizio(#9/15/2018#, #6/30/2019#, Lavoratore:="ALTRO")
+        Servizio(#9/15/2015#, #6/30/2016#)
+        Assert.True(InserisciInDatiUtili())
+        ' la cancellazione dei dati presenti non riesce: nessun nuovo dato si aggiunge ai vecchi
+        ArchivioRifiuta("DELETE")
+        Servizio(#9/15/2016#, #6/30/2017#)
+        DsCalcoli.AnniPreruoloReligioneTotale.Clear()
+        Using Risposte As New Messaggi(DialogResult.Yes)
+            Assert.False(InserisciInDatiUtili())
+        End Using
+        ' un inserimento che non riesce non resta in memoria come salvato
+        ArchivioRifiuta("INSERT")
+        C_Anagrafe.CodiceDipende = "ALTRO"
+        DsCalcoli.AnniPreruoloReligioneTotale.Clear()
+        Using Risposte As New Messaggi
+            InserisciInDatiUtili()
+            Assert.NotEmpty(Risposte.Testi)
+        End Using
+        Assert.Empty(DsArchivi.DatiUtiliPreruoloReligione.Select("CodiceLavoratore = 'ALTRO'"))
+        C_Anagrafe.CodiceDipende = Codice
+        RicaricaArchivio()
+        Assert.Equal({"2015 286 True 120"}, DatiUtili())
+    End Sub
+
     <Fact>
     Public Sub NumeroAnniPreruoloValidiContaGliAnniValidiConTitoloDelDocente()
         AvviaSuArchivi()
