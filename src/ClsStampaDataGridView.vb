@@ -98,6 +98,14 @@ Public Class ClsStampaDataGridView
 
     End Sub
 
+    ''' <summary>
+    ''' The grid's visible columns in the order the grid shows them, the columns every print loop
+    ''' walks.
+    ''' </summary>
+    Private Function ColonneVisibili() As IEnumerable(Of DataGridViewColumn)
+        Return DataGridView.Columns.Cast(Of DataGridViewColumn).Where(Function(c As DataGridViewColumn) c.Visible).OrderBy(Function(c As DataGridViewColumn) c.DisplayIndex)
+    End Function
+
     '--------------------------------------------------------------------------------------------
 
     Public Sub Draw(ByVal gr As PrintPageEventArgs)
@@ -156,7 +164,7 @@ Public Class ClsStampaDataGridView
         sf.Trimming = StringTrimming.EllipsisCharacter
         sf.FormatFlags = StringFormatFlags.NoWrap
 
-        For Each column As DataGridViewColumn In DataGridView.Columns.Cast(Of DataGridViewColumn).Where(Function(c As DataGridViewColumn) c.Visible).OrderBy(Function(c As DataGridViewColumn) c.DisplayIndex)
+        For Each column As DataGridViewColumn In ColonneVisibili()
 
             Dim r As Rectangle = New Rectangle(CurrentOrigin.X, CurrentOrigin.Y, column.HeaderCell.Size.Width, column.HeaderCell.Size.Height)
 
@@ -263,7 +271,7 @@ Public Class ClsStampaDataGridView
 
         For Each row As DataGridViewRow In DataGridView.Rows
 
-            For Each column As DataGridViewColumn In DataGridView.Columns.Cast(Of DataGridViewColumn).Where(Function(c As DataGridViewColumn) c.Visible).OrderBy(Function(c As DataGridViewColumn) c.DisplayIndex)
+            For Each column As DataGridViewColumn In ColonneVisibili()
 
                 Dim cell As DataGridViewCell = row.Cells(column.Index)
                 Dim cx As Rectangle = New Rectangle(CurrentOrigin.X, CurrentOrigin.Y, cell.Size.Width, cell.Size.Height)
@@ -432,7 +440,7 @@ Public Class ClsStampaDataGridView
 
                 Dim row As DataGridViewRow = .DataGridView.Rows(r)
 
-                For Each column As DataGridViewColumn In .DataGridView.Columns.Cast(Of DataGridViewColumn).Where(Function(c As DataGridViewColumn) c.Visible).OrderBy(Function(c As DataGridViewColumn) c.DisplayIndex)
+                For Each column As DataGridViewColumn In ColonneVisibili()
 
                     Dim cell As DataGridViewCell = row.Cells(column.Index)
                     Dim cx As Rectangle = New Rectangle(.CurrentOrigin.X, .CurrentOrigin.Y, cell.Size.Width, cell.Size.Height)
