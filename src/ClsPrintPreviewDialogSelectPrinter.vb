@@ -62,7 +62,12 @@ Public Class ClsPrintPreviewDialogSelectPrinter
             pdi.AllowSelection = False
             pdi.AllowSomePages = False
             pdi.Document = doc
-            If pdi.ShowDialog(Me) = DialogResult.OK Then
+            ' Se l'anteprima rifa' le pagine mentre la scelta e' aperta, lascia sul documento il
+            ' proprio controller: la stampa deve proseguire con quello con cui e' iniziata
+            Dim Controller As System.Drawing.Printing.PrintController = doc.PrintController
+            Dim Risposta As DialogResult = pdi.ShowDialog(Me)
+            doc.PrintController = Controller
+            If Risposta = DialogResult.OK Then
                 doc.PrinterSettings = pdi.PrinterSettings
             Else
                 e.Cancel = True
