@@ -1526,10 +1526,10 @@ Public Class ClsStampaReport
         TestoIntestazioneColonne(3) = "Mansione"
         TestoIntestazioneColonne(4) = "Posiz Retrib."
         TestoIntestazioneColonne(5) = "Scatto"
-        TestoIntestazioneColonne(6) = "Ore Fatte"
-        TestoIntestazioneColonne(7) = "Ore Mansione"
-        TestoIntestazioneColonne(8) = "Posiz Retrib."
-        TestoIntestazioneColonne(9) = "Posiz Retrib."
+        TestoIntestazioneColonne(6) = "Posiz Retrib."
+        TestoIntestazioneColonne(7) = "Ore Fatte"
+        TestoIntestazioneColonne(8) = "Ore Aggiunt."
+        TestoIntestazioneColonne(9) = "Ore Mansione"
         TestoIntestazioneColonne(10) = "Imp. ad Pers."
 
         'Elementi tabellari
@@ -1944,10 +1944,10 @@ Public Class ClsStampaReport
         TestoIntestazioneColonne(3) = "Mansione"
         TestoIntestazioneColonne(4) = "Posiz Retrib."
         TestoIntestazioneColonne(5) = "Scatto"
-        TestoIntestazioneColonne(6) = "Ore Fatte"
-        TestoIntestazioneColonne(7) = "Ore Mansione"
-        TestoIntestazioneColonne(8) = "Posiz Retrib."
-        TestoIntestazioneColonne(9) = "Posiz Retrib."
+        TestoIntestazioneColonne(6) = "Posiz Retrib."
+        TestoIntestazioneColonne(7) = "Ore Fatte"
+        TestoIntestazioneColonne(8) = "Ore Aggiunt."
+        TestoIntestazioneColonne(9) = "Ore Mansione"
         TestoIntestazioneColonne(10) = "Imp. ad Pers."
 
         'Elementi tabellari

@@ -278,7 +278,8 @@ Public Class FrmTabelle
         Dim TabellaArchivio As String = GrdArchivi.DataSource.ToString
         Dim RigaD As Integer = 0
         Dim RigaA As Integer
-        Dim NumeroDiColonne As Integer = DsArchivi.Tables(TabellaArchivio).Columns.Count
+        ' le colonne della tabella vanno da 1 a NumeroDiColonne - 1: l'indice 0 resta vuoto
+        Dim NumeroDiColonne As Integer = DsArchivi.Tables(TabellaArchivio).Columns.Count + 1
         Dim NumeroDiRighe As Integer
         RigaA = GrdArchivi.Rows.Count
         Dim Fontgrid As Font = GrdArchivi.DefaultCellStyle.Font
@@ -311,7 +312,7 @@ Public Class FrmTabelle
             Dim LunghezzaColonna As Integer = GrdArchivi.Columns(Ordine).Width
             Dim NomeColonna As String = DcTabella.ColumnName
             Dim FormatCella = New StringFormat
-            With DatiTabella(0, Ordine)
+            With DatiTabella(0, Ordine + 1)
                 .Nome = TitoloColonna
                 .Testo = NomeColonna
                 .Larghezza = LunghezzaColonna

@@ -363,9 +363,8 @@ Errore:
 
     Public Function Oremansione(ByVal CodiceMansione As Integer) As Integer
         Dim MyRow As DataRow
-        ' Codes above AssTe (17) are rejected before the lookup, so GuardaRob, AiutCuoco, Inferm
-        ' and Cuoc always give 0 hours here.
-        If CodiceMansione < 0 Or CodiceMansione > AssTe Then
+        ' Codes above RelEle (26), the highest defined, are rejected before the lookup.
+        If CodiceMansione < 0 Or CodiceMansione > RelEle Then
             MsgBar("Errore: Manca il codice della Mansione", 0)
             Return 0
         End If
@@ -752,8 +751,8 @@ Errore:
             DaDateDetMoglie.Fill(Dataset, "DateDetrazioniMoglie")
             DaDetFiglio.Fill(Dataset, "DetrazioniFigli")
             DaDateDetFiglio.Fill(Dataset, "DateDetrazioniFigli")
-            DaDetAltriF.Fill(Dataset, "DetrazioniAltriF")
-            DaDateDetAltriF.Fill(Dataset, "dateDetrazioniAltriF")
+            DaDetAltriF.Fill(Dataset, "Detrazionialtrifamiliari")
+            DaDateDetAltriF.Fill(Dataset, "DateDetrazionialtrifamiliari")
         Catch ex As Exception
             MostraErrore(ex, "Calcolo Detrazioni")
             Return False

@@ -56,8 +56,8 @@ Public Class ServiziRuoloTest
                 F.Show()
                 Application.DoEvents()
                 Assert.Equal(2, F.DvServiziRuolo.Count)
-                ' la mansione e' quella proposta da Nuovo, mai toccata
-                Assert.Equal({"RU001|100|25|3", "RU001|110|25|0"}, F.DvServiziRuolo.Cast(Of DataRowView).Select(Function(r) String.Join("|", r("CodiceLavoratore"), r("CodiceMotivazione"), r("CodiceMansione"), r("AnnoClasseStipendio"))).ToArray())
+                ' la mansione e' quella proposta da Nuovo, mai toccata; l'orario lasciato vuoto e' quello della mansione
+                Assert.Equal({"RU001|100|25|3|18", "RU001|110|25|0|18"}, F.DvServiziRuolo.Cast(Of DataRowView).Select(Function(r) String.Join("|", r("CodiceLavoratore"), r("CodiceMotivazione"), r("CodiceMansione"), r("AnnoClasseStipendio"), r("OrarioSvolto"))).ToArray())
                 Assert.Equal(Importo("Stipendi", 0, #1/1/1996#), F.EtiStipendi.Text)
                 F.BindingContext(F.DvServiziRuolo).Position = 0
                 Application.DoEvents()

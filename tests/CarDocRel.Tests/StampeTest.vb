@@ -277,6 +277,8 @@ Public Class StampeTest
             Assert.True(A.Orizzontale)
             Assert.Contains("Rossi Maria", A.Testo)
             Assert.Equal(4, Conta(A.Testo, "IncAn"))
+            ' anche la prima colonna della tabella, il codice del docente
+            Assert.Equal(4, Conta(A.Testo, "SP001"))
             F.Close()
         End Using
     End Sub
